@@ -1,0 +1,16 @@
+Partial Public Class frmGBSqr54
+    Inherits Form
+
+    ' Move buttons
+
+    ' Status labels
+
+    ' Timers
+
+    ' Display pane
+
+    ' Progress bar
+
+    ' Image list collections
+
+End Class

@@ -1,0 +1,278 @@
+Partial Public Class frmGBSqr54
+    Inherits Form
+
+#Region " Class Module Level Variables "
+
+
+#End Region
+
+
+#Region " Class Methods "
+
+    ''' <summary>
+    ''' Turns the three-by-three block around PosNo a quarter turn. The board must be at least three
+    ''' squares each way, or the block runs past its edge.
+    ''' </summary>
+    Private Sub Rotate9Pcs(ByVal PosNo As Integer, ByVal IsClockwise As Boolean)
+        Dim ColNo As Integer
+        Dim RowNo As Integer
+        Dim MyPos(8) As Integer
+        Dim MyPcNo(8) As Integer
+
+        ' ColNo is the block's left column, clamped so all three columns stay on the board. On a
+        ' five-column board, column 1 or 2 gives columns 1 to 3, and column 5 gives columns 3 to
+        ' 5.
+        Select Case pos(PosNo).Col
+            Case 1
+                ColNo = 1
+
+            Case 2
+                ColNo = 1
+
+            Case nCols
+                ColNo = nCols - 2
+
+            Case Else
+                ColNo = pos(PosNo).Col - 1
+        End Select
+
+        ' Same clamp for rows, so RowNo is the block's top row.
+        Select Case pos(PosNo).Row
+            Case 1
+                RowNo = 1
+
+            Case 2
+                RowNo = 1
+
+            Case nRows
+                RowNo = nRows - 2
+
+            Case Else
+                RowNo = pos(PosNo).Row - 1
+        End Select
+
+        ' Positions count from 1 in row order. With nCols 5, RowNo 2 and ColNo 3, the block covers
+        ' 8 to 10, 13 to 15 and 18 to 20.
+        MyPos(0) = CInt(Math.Floor(((RowNo - 1) * nCols)) + ColNo)
+        MyPos(1) = MyPos(0) + 1
+        MyPos(2) = MyPos(1) + 1
+
+        MyPos(3) = CInt(Math.Floor((RowNo * nCols)) + ColNo)
+        MyPos(4) = MyPos(3) + 1
+        MyPos(5) = MyPos(4) + 1
+
+        MyPos(6) = CInt(Math.Floor(((RowNo + 1) * nCols)) + ColNo)
+        MyPos(7) = MyPos(6) + 1
+        MyPos(8) = MyPos(7) + 1
+
+        ' Piece numbers are read once, before anything moves. They go in ring order clockwise from
+        ' the top-left corner, with the centre last. Corners sit at even indices and edges at odd
+        ' ones, so a quarter turn moves every piece two steps round the ring.
+        MyPcNo(0) = pos(MyPos(0)).PcNo
+        MyPcNo(1) = pos(MyPos(1)).PcNo
+        MyPcNo(2) = pos(MyPos(2)).PcNo
+        MyPcNo(3) = pos(MyPos(5)).PcNo
+        MyPcNo(4) = pos(MyPos(8)).PcNo
+        MyPcNo(5) = pos(MyPos(7)).PcNo
+        MyPcNo(6) = pos(MyPos(6)).PcNo
+        MyPcNo(7) = pos(MyPos(3)).PcNo
+        MyPcNo(8) = pos(MyPos(4)).PcNo
+
+        If IsClockwise Then
+            Dim X As Integer
+            Dim Y As Integer
+            Dim PcPos As Integer
+            Dim PcRow As Integer
+            Dim PcCol As Integer
+            Dim PcDeg As Integer
+            ' The first corner's place is saved because its values are overwritten before the last
+            ' corner in the cycle takes them.
+            X = CInt(pc(MyPcNo(0)).Obj.Location.X)
+            Y = CInt(pc(MyPcNo(0)).Obj.Location.Y)
+            PcPos = pc(MyPcNo(0)).Pos
+            PcRow = pc(MyPcNo(0)).Row
+            PcCol = pc(MyPcNo(0)).Col
+            PcDeg = pc(MyPcNo(0)).Deg
+
+            ' Each piece takes the place of the next one in the cycle before that piece moves, so
+            ' the values copied are still unchanged.
+            pc(MyPcNo(0)).Obj.Location = New Point(CInt(pc(MyPcNo(2)).Obj.Location.X), CInt(pc(MyPcNo(2)).Obj.Location.Y))
+            pc(MyPcNo(0)).Pos = pc(MyPcNo(2)).Pos
+            pc(MyPcNo(0)).Row = pc(MyPcNo(2)).Row
+            pc(MyPcNo(0)).Col = pc(MyPcNo(2)).Col
+            ' Rotate90FlipNone turns the image a quarter turn clockwise. The recorded angle is
+            ' updated straight after so the two stay in step.
+            pc(MyPcNo(0)).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate90FlipNone)
+            pc(MyPcNo(0)).Deg = CalcDeg(MyPcNo(0), True)
+            ' The pos entry is repointed as each piece lands, so by the end every square in the
+            ' block names its new piece.
+            pos(pc(MyPcNo(0)).Pos).PcNo = MyPcNo(0)
+
+            pc(MyPcNo(2)).Obj.Location = New Point(CInt(pc(MyPcNo(4)).Obj.Location.X), CInt(pc(MyPcNo(4)).Obj.Location.Y))
+            pc(MyPcNo(2)).Pos = pc(MyPcNo(4)).Pos
+            pc(MyPcNo(2)).Row = pc(MyPcNo(4)).Row
+            pc(MyPcNo(2)).Col = pc(MyPcNo(4)).Col
+            pc(MyPcNo(2)).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate90FlipNone)
+            pc(MyPcNo(2)).Deg = CalcDeg(MyPcNo(2), True)
+            pos(pc(MyPcNo(2)).Pos).PcNo = MyPcNo(2)
+
+            pc(MyPcNo(4)).Obj.Location = New Point(CInt(pc(MyPcNo(6)).Obj.Location.X), CInt(pc(MyPcNo(6)).Obj.Location.Y))
+            pc(MyPcNo(4)).Pos = pc(MyPcNo(6)).Pos
+            pc(MyPcNo(4)).Row = pc(MyPcNo(6)).Row
+            pc(MyPcNo(4)).Col = pc(MyPcNo(6)).Col
+            pc(MyPcNo(4)).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate90FlipNone)
+            pc(MyPcNo(4)).Deg = CalcDeg(MyPcNo(4), True)
+            pos(pc(MyPcNo(4)).Pos).PcNo = MyPcNo(4)
+
+            pc(MyPcNo(6)).Obj.Location = New Point(X, Y)
+            pc(MyPcNo(6)).Pos = PcPos
+            pc(MyPcNo(6)).Row = PcRow
+            pc(MyPcNo(6)).Col = PcCol
+            pc(MyPcNo(6)).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate90FlipNone)
+            pc(MyPcNo(6)).Deg = CalcDeg(MyPcNo(6), True)
+            pos(pc(MyPcNo(6)).Pos).PcNo = MyPcNo(6)
+
+
+            ' The edge pieces form a second four-step cycle, handled the same way as the corners.
+            X = CInt(pc(MyPcNo(1)).Obj.Location.X)
+            Y = CInt(pc(MyPcNo(1)).Obj.Location.Y)
+            PcPos = pc(MyPcNo(1)).Pos
+            PcRow = pc(MyPcNo(1)).Row
+            PcCol = pc(MyPcNo(1)).Col
+            PcDeg = pc(MyPcNo(1)).Deg
+
+            pc(MyPcNo(1)).Obj.Location = New Point(CInt(pc(MyPcNo(3)).Obj.Location.X), CInt(pc(MyPcNo(3)).Obj.Location.Y))
+            pc(MyPcNo(1)).Pos = pc(MyPcNo(3)).Pos
+            pc(MyPcNo(1)).Row = pc(MyPcNo(3)).Row
+            pc(MyPcNo(1)).Col = pc(MyPcNo(3)).Col
+            pc(MyPcNo(1)).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate90FlipNone)
+            pc(MyPcNo(1)).Deg = CalcDeg(MyPcNo(1), True)
+            pos(pc(MyPcNo(1)).Pos).PcNo = MyPcNo(1)
+
+            pc(MyPcNo(3)).Obj.Location = New Point(CInt(pc(MyPcNo(5)).Obj.Location.X), CInt(pc(MyPcNo(5)).Obj.Location.Y))
+            pc(MyPcNo(3)).Pos = pc(MyPcNo(5)).Pos
+            pc(MyPcNo(3)).Row = pc(MyPcNo(5)).Row
+            pc(MyPcNo(3)).Col = pc(MyPcNo(5)).Col
+            pc(MyPcNo(3)).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate90FlipNone)
+            pc(MyPcNo(3)).Deg = CalcDeg(MyPcNo(3), True)
+            pos(pc(MyPcNo(3)).Pos).PcNo = MyPcNo(3)
+
+            pc(MyPcNo(5)).Obj.Location = New Point(CInt(pc(MyPcNo(7)).Obj.Location.X), CInt(pc(MyPcNo(7)).Obj.Location.Y))
+            pc(MyPcNo(5)).Pos = pc(MyPcNo(7)).Pos
+            pc(MyPcNo(5)).Row = pc(MyPcNo(7)).Row
+            pc(MyPcNo(5)).Col = pc(MyPcNo(7)).Col
+            pc(MyPcNo(5)).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate90FlipNone)
+            pc(MyPcNo(5)).Deg = CalcDeg(MyPcNo(5), True)
+            pos(pc(MyPcNo(5)).Pos).PcNo = MyPcNo(5)
+
+            pc(MyPcNo(7)).Obj.Location = New Point(X, Y)
+            pc(MyPcNo(7)).Pos = PcPos
+            pc(MyPcNo(7)).Row = PcRow
+            pc(MyPcNo(7)).Col = PcCol
+            pc(MyPcNo(7)).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate90FlipNone)
+            pc(MyPcNo(7)).Deg = CalcDeg(MyPcNo(7), True)
+            pos(pc(MyPcNo(7)).Pos).PcNo = MyPcNo(7)
+
+            ' The centre piece keeps its square and only turns.
+            pc(MyPcNo(8)).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate90FlipNone)
+            pc(MyPcNo(8)).Deg = CalcDeg(MyPcNo(8), True)
+        Else
+            Dim X As Integer
+            Dim Y As Integer
+            Dim PcPos As Integer
+            Dim PcRow As Integer
+            Dim PcCol As Integer
+            Dim PcDeg As Integer
+            X = CInt(pc(MyPcNo(0)).Obj.Location.X)
+            Y = CInt(pc(MyPcNo(0)).Obj.Location.Y)
+            PcPos = pc(MyPcNo(0)).Pos
+            PcRow = pc(MyPcNo(0)).Row
+            PcCol = pc(MyPcNo(0)).Col
+            PcDeg = pc(MyPcNo(0)).Deg
+
+            ' Anticlockwise runs the same cycles in reverse. The top-left piece goes to
+            ' bottom-left, bottom-left to bottom-right, bottom-right to top-right, and top-right
+            ' to the saved top-left.
+            pc(MyPcNo(0)).Obj.Location = New Point(CInt(pc(MyPcNo(6)).Obj.Location.X), CInt(pc(MyPcNo(6)).Obj.Location.Y))
+            pc(MyPcNo(0)).Pos = pc(MyPcNo(6)).Pos
+            pc(MyPcNo(0)).Row = pc(MyPcNo(6)).Row
+            pc(MyPcNo(0)).Col = pc(MyPcNo(6)).Col
+            ' Rotate270FlipNone turns the image a quarter turn anticlockwise.
+            pc(MyPcNo(0)).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate270FlipNone)
+            pc(MyPcNo(0)).Deg = CalcDeg(MyPcNo(0), False)
+            pos(pc(MyPcNo(0)).Pos).PcNo = MyPcNo(0)
+
+            pc(MyPcNo(6)).Obj.Location = New Point(CInt(pc(MyPcNo(4)).Obj.Location.X), CInt(pc(MyPcNo(4)).Obj.Location.Y))
+            pc(MyPcNo(6)).Pos = pc(MyPcNo(4)).Pos
+            pc(MyPcNo(6)).Row = pc(MyPcNo(4)).Row
+            pc(MyPcNo(6)).Col = pc(MyPcNo(4)).Col
+            pc(MyPcNo(6)).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate270FlipNone)
+            pc(MyPcNo(6)).Deg = CalcDeg(MyPcNo(6), False)
+            pos(pc(MyPcNo(6)).Pos).PcNo = MyPcNo(6)
+
+            pc(MyPcNo(4)).Obj.Location = New Point(CInt(pc(MyPcNo(2)).Obj.Location.X), CInt(pc(MyPcNo(2)).Obj.Location.Y))
+            pc(MyPcNo(4)).Pos = pc(MyPcNo(2)).Pos
+            pc(MyPcNo(4)).Row = pc(MyPcNo(2)).Row
+            pc(MyPcNo(4)).Col = pc(MyPcNo(2)).Col
+            pc(MyPcNo(4)).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate270FlipNone)
+            pc(MyPcNo(4)).Deg = CalcDeg(MyPcNo(4), False)
+            pos(pc(MyPcNo(4)).Pos).PcNo = MyPcNo(4)
+
+            pc(MyPcNo(2)).Obj.Location = New Point(X, Y)
+            pc(MyPcNo(2)).Pos = PcPos
+            pc(MyPcNo(2)).Row = PcRow
+            pc(MyPcNo(2)).Col = PcCol
+            pc(MyPcNo(2)).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate270FlipNone)
+            pc(MyPcNo(2)).Deg = CalcDeg(MyPcNo(2), False)
+            pos(pc(MyPcNo(2)).Pos).PcNo = MyPcNo(2)
+
+            ' The edges reverse the same way: top to left, left to bottom, bottom to right, right
+            ' to the saved top.
+            X = CInt(pc(MyPcNo(1)).Obj.Location.X)
+            Y = CInt(pc(MyPcNo(1)).Obj.Location.Y)
+            PcPos = pc(MyPcNo(1)).Pos
+            PcRow = pc(MyPcNo(1)).Row
+            PcCol = pc(MyPcNo(1)).Col
+            PcDeg = pc(MyPcNo(1)).Deg
+
+            pc(MyPcNo(1)).Obj.Location = New Point(CInt(pc(MyPcNo(7)).Obj.Location.X), CInt(pc(MyPcNo(7)).Obj.Location.Y))
+            pc(MyPcNo(1)).Pos = pc(MyPcNo(7)).Pos
+            pc(MyPcNo(1)).Row = pc(MyPcNo(7)).Row
+            pc(MyPcNo(1)).Col = pc(MyPcNo(7)).Col
+            pc(MyPcNo(1)).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate270FlipNone)
+            pc(MyPcNo(1)).Deg = CalcDeg(MyPcNo(1), False)
+            pos(pc(MyPcNo(1)).Pos).PcNo = MyPcNo(1)
+
+            pc(MyPcNo(7)).Obj.Location = New Point(CInt(pc(MyPcNo(5)).Obj.Location.X), CInt(pc(MyPcNo(5)).Obj.Location.Y))
+            pc(MyPcNo(7)).Pos = pc(MyPcNo(5)).Pos
+            pc(MyPcNo(7)).Row = pc(MyPcNo(5)).Row
+            pc(MyPcNo(7)).Col = pc(MyPcNo(5)).Col
+            pc(MyPcNo(7)).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate270FlipNone)
+            pc(MyPcNo(7)).Deg = CalcDeg(MyPcNo(7), False)
+            pos(pc(MyPcNo(7)).Pos).PcNo = MyPcNo(7)
+
+            pc(MyPcNo(5)).Obj.Location = New Point(CInt(pc(MyPcNo(3)).Obj.Location.X), CInt(pc(MyPcNo(3)).Obj.Location.Y))
+            pc(MyPcNo(5)).Pos = pc(MyPcNo(3)).Pos
+            pc(MyPcNo(5)).Row = pc(MyPcNo(3)).Row
+            pc(MyPcNo(5)).Col = pc(MyPcNo(3)).Col
+            pc(MyPcNo(5)).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate270FlipNone)
+            pc(MyPcNo(5)).Deg = CalcDeg(MyPcNo(5), False)
+            pos(pc(MyPcNo(5)).Pos).PcNo = MyPcNo(5)
+
+            pc(MyPcNo(3)).Obj.Location = New Point(X, Y)
+            pc(MyPcNo(3)).Pos = PcPos
+            pc(MyPcNo(3)).Row = PcRow
+            pc(MyPcNo(3)).Col = PcCol
+            pc(MyPcNo(3)).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate270FlipNone)
+            pc(MyPcNo(3)).Deg = CalcDeg(MyPcNo(3), False)
+            pos(pc(MyPcNo(3)).Pos).PcNo = MyPcNo(3)
+
+            pc(MyPcNo(8)).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate270FlipNone)
+            pc(MyPcNo(8)).Deg = CalcDeg(MyPcNo(8), False)
+        End If
+
+    End Sub
+
+#End Region
+
+End Class
