@@ -359,7 +359,7 @@ Partial Public Class frmGBSqr54
 
             ' The file sits in the program's folder and is named after syreza.exe, the name .NET
             ' uses for that program's configuration file.
-            currentDir = New FileInfo(strLocation & "\syreza.exe.config")
+            currentDir = New FileInfo(strLocation & Path.DirectorySeparatorChar & "syreza.exe.config")
 
             If File.Exists(currentDir.ToString()) = False Then CreateConfig(currentDir.ToString())
 
@@ -487,7 +487,7 @@ Partial Public Class frmGBSqr54
 
             Dim currentDir As FileInfo
 
-            currentDir = New FileInfo(strLocation & "\syreza.exe.config")
+            currentDir = New FileInfo(strLocation & Path.DirectorySeparatorChar & "syreza.exe.config")
 
             ' Clearing the attributes first lets Delete succeed on a read-only file, which
             ' File.Delete would otherwise refuse.

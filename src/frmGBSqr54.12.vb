@@ -256,6 +256,82 @@ Partial Public Class frmGBSqr54
         nLoadSqFLG.Dispose()
     End Sub
 
+    ''' <summary>
+    ''' Reads a game written by SaveGame, applies its options as Options does after OK, and goes on
+    ''' playing it as it was saved: the shuffle and then every game move are replayed, so all of
+    ''' them can be undone and none redone.
+    ''' </summary>
+    Private Sub LoadGame(ByVal fName As String)
+        Dim xDoc As New XmlDocument
+        Dim xNode As XmlNode
+        Dim strARGB As String
+        Dim i As Integer
+        Try
+            xDoc.Load(fName)
+
+            With xDoc("Syreza")("Options")
+                strARGB = .Item("BCForm").InnerText
+                BCForm = Color.FromArgb(ARGBVal(strARGB, 1), ARGBVal(strARGB, 2), ARGBVal(strARGB, 3), ARGBVal(strARGB, 4))
+                strARGB = .Item("BCGameboard").InnerText
+                BCGameboard = Color.FromArgb(ARGBVal(strARGB, 1), ARGBVal(strARGB, 2), ARGBVal(strARGB, 3), ARGBVal(strARGB, 4))
+                strARGB = .Item("BCDisplay").InnerText
+                BCDisplay = Color.FromArgb(ARGBVal(strARGB, 1), ARGBVal(strARGB, 2), ARGBVal(strARGB, 3), ARGBVal(strARGB, 4))
+                strARGB = .Item("BCBorder").InnerText
+                BCBorder = Color.FromArgb(ARGBVal(strARGB, 1), ARGBVal(strARGB, 2), ARGBVal(strARGB, 3), ARGBVal(strARGB, 4))
+                strARGB = .Item("BCMover").InnerText
+                BCMover = Color.FromArgb(ARGBVal(strARGB, 1), ARGBVal(strARGB, 2), ARGBVal(strARGB, 3), ARGBVal(strARGB, 4))
+                PcBorderStyle = .Item("PcBorderStyle").InnerText
+                SoundIsEnabled = CBool(.Item("SoundIsEnabled").InnerText)
+                SoundClass.File = .Item("SoundFile").InnerText
+                ' An empty file name is written for no background image.
+                strBIForm = .Item("BIFormFile").InnerText
+                strBIGameboard = .Item("BIGameboardFile").InnerText
+                strBIBorder = .Item("BIBorderFile").InnerText
+                If strBIForm = "" Then strBIForm = Nothing
+                If strBIGameboard = "" Then strBIGameboard = Nothing
+                If strBIBorder = "" Then strBIBorder = Nothing
+            End With
+            UpdateColorSettings()
+            UpdateBackgroundImages()
+            UpdateTitleImage()
+            UpdateLabelsAndPBarColor()
+            PnlPicImage.BackColor = BCBorder
+
+            With xDoc("Syreza")("GameData")
+                Shape = .Item("shape").InnerText
+                strImagePathFilename = .Item("strImagePathFilename").InnerText
+                ImageName = .Item("ImageName").InnerText
+                ImageIsLandscape = CBool(.Item("ImageIsLandscape").InnerText)
+                tTimeSpanStart = New TimeSpan(CLng(.Item("tTimeSpanStart").InnerText))
+            End With
+            imgOpen = Image.FromFile(strImagePathFilename)
+            NewGameSelected()
+
+            i = 0
+            For Each xNode In xDoc("Syreza")("ShuffleMoves")
+                i = i + 1
+                sMove(i).Num = CInt(xNode.Attributes("Num").Value)
+                sMove(i).PosNo = CInt(xNode.Attributes("PosNo").Value)
+                sMove(i).IsCW = CBool(xNode.Attributes("IsCW").Value)
+            Next
+
+            ' No sound is played while the moves are replayed.
+            SoundClass.Enabled = False
+            StartGame(False)
+            For Each xNode In xDoc("Syreza")("GameMoves")
+                PosClicked = CInt(xNode.Attributes("PosNo").Value)
+                RotationIsCW = CBool(xNode.Attributes("IsCW").Value)
+                RotatePieces()
+            Next
+            SoundClass.Enabled = SoundIsEnabled
+            ' The replay is not counted as playing time.
+            tTimeStart = Now
+        Catch ex As Exception
+            MsgBox(ex.ToString)
+            NewGameSelected()
+        End Try
+    End Sub
+
     Private Sub Completed()
         ' No congratulations when the Solve button finished the puzzle, no game is running, no
         ' move has been made, or pieces are still being shuffled.

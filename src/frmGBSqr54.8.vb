@@ -273,6 +273,127 @@ Partial Public Class frmGBSqr54
 
     End Sub
 
+    ''' <summary>
+    ''' Turns the four-by-four block that PositionMover16Pc frames for PosNo a quarter turn.
+    ''' </summary>
+    Private Sub Rotate16Pcs(ByVal PosNo As Integer, ByVal IsClockwise As Boolean)
+        Dim ColNo As Integer
+        Dim RowNo As Integer
+        Dim MyPos(15) As Integer
+        Dim MyPcNo(15) As Integer
+        Dim r, c, n As Integer
+
+        ' The block's left column: columns 1 and 2 pin it to the edge, the last column takes the
+        ' last four, and any other column has two columns to its left.
+        Select Case pos(PosNo).Col
+            Case 1, 2
+                ColNo = 1
+            Case nCols
+                ColNo = nCols - 3
+            Case Else
+                ColNo = pos(PosNo).Col - 2
+        End Select
+
+        ' Same clamp for rows, so RowNo is the block's top row.
+        Select Case pos(PosNo).Row
+            Case 1, 2
+                RowNo = 1
+            Case nRows
+                RowNo = nRows - 3
+            Case Else
+                RowNo = pos(PosNo).Row - 2
+        End Select
+
+        ' Squares are taken in row order, and every piece number is read before anything moves.
+        For r = 0 To 3
+            For c = 0 To 3
+                MyPos(r * 4 + c) = (RowNo - 1 + r) * nCols + ColNo + c
+                MyPcNo(r * 4 + c) = pos(MyPos(r * 4 + c)).PcNo
+            Next
+        Next
+
+        ' Clockwise, the piece at row r and column c goes to row c and column 3 - r; anticlockwise,
+        ' to row 3 - c and column r. Each piece turns its picture and angle the same way.
+        For r = 0 To 3
+            For c = 0 To 3
+                n = MyPcNo(r * 4 + c)
+                If IsClockwise Then
+                    pc(n).Pos = MyPos(c * 4 + 3 - r)
+                    pc(n).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate90FlipNone)
+                Else
+                    pc(n).Pos = MyPos((3 - c) * 4 + r)
+                    pc(n).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate270FlipNone)
+                End If
+                pc(n).Obj.Location = New Point(pos(pc(n).Pos).X, pos(pc(n).Pos).Y)
+                pc(n).Row = pos(pc(n).Pos).Row
+                pc(n).Col = pos(pc(n).Pos).Col
+                pc(n).Deg = CalcDeg(n, IsClockwise)
+                pos(pc(n).Pos).PcNo = n
+            Next
+        Next
+
+    End Sub
+
+    ''' <summary>
+    ''' Turns the five-by-five block that PositionMover25Pc frames for PosNo a quarter turn. The
+    ''' centre piece keeps its square and only turns.
+    ''' </summary>
+    Private Sub Rotate25Pcs(ByVal PosNo As Integer, ByVal IsClockwise As Boolean)
+        Dim ColNo As Integer
+        Dim RowNo As Integer
+        Dim MyPos(24) As Integer
+        Dim MyPcNo(24) As Integer
+        Dim r, c, n As Integer
+
+        ' Columns 1 to 3 pin the block to the edge, the last column takes the last five, and any
+        ' other column has three columns to its left.
+        Select Case pos(PosNo).Col
+            Case 1, 2, 3
+                ColNo = 1
+            Case nCols
+                ColNo = nCols - 4
+            Case Else
+                ColNo = pos(PosNo).Col - 3
+        End Select
+
+        Select Case pos(PosNo).Row
+            Case 1, 2, 3
+                RowNo = 1
+            Case nRows
+                RowNo = nRows - 4
+            Case Else
+                RowNo = pos(PosNo).Row - 3
+        End Select
+
+        For r = 0 To 4
+            For c = 0 To 4
+                MyPos(r * 5 + c) = (RowNo - 1 + r) * nCols + ColNo + c
+                MyPcNo(r * 5 + c) = pos(MyPos(r * 5 + c)).PcNo
+            Next
+        Next
+
+        ' Clockwise, row r and column c go to row c and column 4 - r; anticlockwise, to row 4 - c
+        ' and column r.
+        For r = 0 To 4
+            For c = 0 To 4
+                n = MyPcNo(r * 5 + c)
+                If IsClockwise Then
+                    pc(n).Pos = MyPos(c * 5 + 4 - r)
+                    pc(n).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate90FlipNone)
+                Else
+                    pc(n).Pos = MyPos((4 - c) * 5 + r)
+                    pc(n).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate270FlipNone)
+                End If
+                pc(n).Obj.Location = New Point(pos(pc(n).Pos).X, pos(pc(n).Pos).Y)
+                pc(n).Row = pos(pc(n).Pos).Row
+                pc(n).Col = pos(pc(n).Pos).Col
+                pc(n).Deg = CalcDeg(n, IsClockwise)
+                pos(pc(n).Pos).PcNo = n
+            Next
+        Next
+
+    End Sub
+
 #End Region
 
 End Class

@@ -3,7 +3,6 @@ Partial Public Class frmGBSqr54
 
     '///////////////////////////////////////////////////////////////////////////////////////////////
     '               Constants
-    Public Const nCells As Integer = 54
 
     '               Variables
 
@@ -442,6 +441,64 @@ Partial Public Class frmGBSqr54
         frmNew.Dispose()
         ' This runs whether the dialog returned OK or not.
         NewGameSelected()
+    End Sub
+
+    ''' <summary>
+    ''' A freeware release past its years starts nothing.
+    ''' </summary>
+    Private Sub btnShuffle_Click(ByVal sender As  System.Object , ByVal e As  System.EventArgs ) Handles btnShuffle.Click
+        If ReleaseIsExpired() Then Exit Sub
+        Cursor = Cursors.WaitCursor
+        StartGame(True)
+        Cursor = Cursors.Default
+    End Sub
+
+    ''' <summary>
+    ''' Cuts the current picture into the pieces of the current shape and starts the clock. A new
+    ''' game is shuffled; a loaded game replays the shuffle that LoadGame left in sMove, and its
+    ''' clock goes on from the tTimeSpanStart that LoadGame read.
+    ''' </summary>
+    Private Sub StartGame(ByVal IsNewGame As Boolean)
+        ' UpdatePanelImageSizeAndLocation sets nCellDim, which AssignPieceVariables reads.
+        UpdatePanelImageSizeAndLocation()
+        UpdateRowsAndCols()
+        AssignPieceVariables()
+        AssignImageToPieces()
+        DefineMoverNSides()
+        InitializeMoverSquare()
+        SetPieceBorder(PcBorderStyle)
+        ShowPiecesHidePreview()
+        ' RotatePieces ignores every move while no game is playing.
+        SqIsPlaying = True
+        SolveIsClicked = False
+        If IsNewGame Then
+            ShufflePieces()
+            tTimeSpanStart = TimeSpan.Zero
+        Else
+            ShufflingIsActive = True
+            For i As Integer = 1 To sMoves
+                PosClicked = sMove(i).PosNo
+                RotationIsCW = sMove(i).IsCW
+                RotatePieces()
+            Next i
+            ShufflingIsActive = False
+        End If
+
+        ' The shuffle stays in sMove for the solve; the player's own moves, undo and redo start
+        ' from zero.
+        nMoves = 0
+        pMoves = 0
+        uMovesMax = 0
+        rMovesMax = 0
+        lblMoves.Text = ""
+
+        tTimeSpan = tTimeSpanStart
+        tTimeSpanPrev = tTimeSpanStart
+        ClockIsAdjusted = False
+        tTimeStart = Now
+        TimerSq.Start()
+        ShowGameStatus()
+        UpdateButtonsStatus()
     End Sub
 
 

@@ -202,7 +202,7 @@ Partial Public Class frmGBSqr54
     ''' already be set, and must end with a path separator, when this form is created, because
     ''' "Square\" is appended directly.
     ''' </summary>
-    Private strSquareImagesPath As String = frmSelectPuzzle.strImagesPath & "Square\"
+    Private strSquareImagesPath As String = frmSelectPuzzle.strImagesPath & "Square" & IO.Path.DirectorySeparatorChar
     Private strSquareStartImage As String = strSquareImagesPath & "Syreza Square.png"
     Private imgSquareStart As Image
 

@@ -519,7 +519,7 @@ Public Class frmNewGame
             ' Mid is 1-based and LastIndexOf is 0-based, so +2 starts just after the backslash,
             ' and -5 also drops the extension. For example, "C:\A\B.png" gives a start of 6 and a
             ' length of 10-4-5=1, which is "B".
-            Dim tempImgName As String = Mid(tempImgFile, tempImgFile.LastIndexOf("\") + 2, tempImgFile.Length - tempImgFile.LastIndexOf("\") - 5)
+            Dim tempImgName As String = Mid(tempImgFile, tempImgFile.LastIndexOf(IO.Path.DirectorySeparatorChar) + 2, tempImgFile.Length - tempImgFile.LastIndexOf(IO.Path.DirectorySeparatorChar) - 5)
             Try
                 If IO.File.Exists(tempImgFile) Then
 

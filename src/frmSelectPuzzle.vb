@@ -18,13 +18,13 @@ Public Class frmSelectPuzzle
     ''' Folder paths end in a backslash so file names append directly; all sit under the
     ''' executable's folder.
     ''' </summary>
-    Public Shared strInstallPath As String = Application.StartupPath & "\"
-    Public Shared strGraphicsPath As String = strInstallPath & "graphics\"
-    Public Shared strSoundsPath As String = strInstallPath & "sounds\"
-    Public Shared strSavePath As String = strInstallPath & "save\"
-    Public Shared strBackgroundsPath As String = strGraphicsPath & "backgrounds\"
-    Public Shared strImagesPath As String = strGraphicsPath & "images\"
-    Public Shared strHelpPath As String = strInstallPath & "help\"
+    Public Shared strInstallPath As String = Application.StartupPath & Path.DirectorySeparatorChar
+    Public Shared strGraphicsPath As String = strInstallPath & "graphics" & Path.DirectorySeparatorChar
+    Public Shared strSoundsPath As String = strInstallPath & "sounds" & Path.DirectorySeparatorChar
+    Public Shared strSavePath As String = strInstallPath & "save" & Path.DirectorySeparatorChar
+    Public Shared strBackgroundsPath As String = strGraphicsPath & "backgrounds" & Path.DirectorySeparatorChar
+    Public Shared strImagesPath As String = strGraphicsPath & "images" & Path.DirectorySeparatorChar
+    Public Shared strHelpPath As String = strInstallPath & "help" & Path.DirectorySeparatorChar
 
     ' Default values for the Preferences file
     Public Shared BCFormDef As Color = Color.DimGray
