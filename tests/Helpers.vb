@@ -1,0 +1,71 @@
+Imports System.IO
+Imports System.Reflection
+
+''' <summary>
+''' Reaches the program's own members, whatever their access, and answers its dialogs.
+''' </summary>
+Public Module Helpers
+
+    Private Const Flags As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Static
+
+    Public Function ProgramFile(ByVal name As String) As String
+        Return Path.Combine(Path.GetDirectoryName(Path.GetFullPath(Environment.GetCommandLineArgs()(0))), name)
+    End Function
+
+    ''' <summary>
+    ''' A field or property of o by name.
+    ''' </summary>
+    Public Function Member(ByVal o As Object, ByVal name As String) As Object
+        Dim f As FieldInfo = o.GetType().GetField(name, Flags)
+        If f IsNot Nothing Then Return f.GetValue(o)
+        Return o.GetType().GetProperty(name, Flags).GetValue(o, Nothing)
+    End Function
+
+    Public Sub SetMember(ByVal o As Object, ByVal name As String, ByVal value As Object)
+        o.GetType().GetField(name, Flags).SetValue(o, value)
+    End Sub
+
+    Public Function CallMember(ByVal o As Object, ByVal name As String, ByVal ParamArray args As Object()) As Object
+        Return o.GetType().GetMethod(name, Flags).Invoke(o, args)
+    End Function
+
+    ''' <summary>
+    ''' Once a form of type T shows, answer runs on it from inside its message loop.
+    ''' </summary>
+    Public Sub WhenShown(Of T As Form)(ByVal answer As Action(Of T))
+        Dim tick As New Timer With {.Interval = 50}
+        AddHandler tick.Tick, Sub()
+                                  For Each f As Form In Application.OpenForms
+                                      If TypeOf f Is T AndAlso f.Visible Then
+                                          tick.Stop()
+                                          answer(CType(f, T))
+                                          Exit For
+                                      End If
+                                  Next
+                              End Sub
+        tick.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Handles messages until done is true.
+    ''' </summary>
+    Public Sub Pump(ByVal done As Func(Of Boolean))
+        Dim limit As Date = Now.AddSeconds(60)
+        Do Until done()
+            Assert.True(Now < limit, "timed out")
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' A board as the menu opens it, shown without blocking.
+    ''' </summary>
+    Public Function OpenBoard() As frmGBSqr54
+        Dim board As New frmGBSqr54
+        board.Show()
+        Application.DoEvents()
+        Return board
+    End Function
+
+End Module

@@ -1,0 +1,111 @@
+Imports System.IO
+Imports System.Xml
+
+''' <summary>
+''' The menu, the board's start with its settings file, and the Best Time list.
+''' </summary>
+Public Class StartTests
+
+    <Test>
+    Public Sub MenuOpensTheBoardAndExitEnds()
+        Dim menu As frmSelectPuzzle = Nothing
+        Dim boardShowsPreview, menuHidden, menuBack As Boolean
+        WhenShown(Of frmSelectPuzzle)(
+            Sub(m)
+                menu = m
+                WhenShown(Of frmGBSqr54)(
+                    Sub(b)
+                        boardShowsPreview = Not CBool(Member(b, "SqIsPlaying")) And Member(b, "pcPreview").Visible _
+                            And Member(b, "lblRemarks").Text = "F R E E W A R E   R E L E A S E"
+                        menuHidden = Not m.Visible
+                        Member(b, "btnExit").PerformClick()
+                    End Sub)
+                Member(m, "btnSquare").PerformClick()
+                menuBack = m.Visible
+                Member(m, "btnExit").PerformClick()
+            End Sub)
+        GetType(frmSelectPuzzle).Assembly.GetType("Syreza.Start").GetMethod("Main").Invoke(Nothing, Nothing)
+        Assert.Equal("Version 1.0 Build 0", Split(Member(menu, "lblFooter").Text, vbCrLf)(0))
+        Assert.True(boardShowsPreview)
+        Assert.True(menuHidden)
+        Assert.True(menuBack)
+        Assert.Empty(Directory.GetFileSystemEntries(ProgramFile(""), "*\*"))
+    End Sub
+
+    <Test>
+    Public Sub OptionsSavedAsDefaultAreReadAtTheNextStart()
+        Dim board As frmGBSqr54 = OpenBoard()
+        WhenShown(Of frmOptions)(
+            Sub(o)
+                Member(o, "btnForm").PerformClick()
+                CallMember(Member(o, "PictureBox29"), "OnClick", EventArgs.Empty)
+                Member(o, "chkSave").Checked = True
+                Member(o, "btnOK").PerformClick()
+            End Sub)
+        Member(board, "btnOptions").PerformClick()
+        board.Close()
+        Dim config As String = File.ReadAllText(ProgramFile("syreza.exe.config"))
+        Assert.Contains("<add key=""BCForm"" value=""255 0 0 192"" />", config)
+        Assert.Contains("<add key=""TrialRelease"" value=""True"" />", config)
+
+        Assert.Null(Runner.InNewStart(GetType(StartTests), "BoardHasTheSavedFormColour"))
+    End Sub
+
+    Public Sub BoardHasTheSavedFormColour()
+        Assert.Equal(Color.FromArgb(0, 0, 192).ToArgb(), OpenBoard().BackColor.ToArgb())
+    End Sub
+
+    <Test>
+    Public Sub ASettingsFileThatIsNoTrialAsksForAProductKey()
+        Dim board As frmGBSqr54 = OpenBoard()
+        SetMember(board, "ReleaseIsFreeware", False)
+        CallMember(board, "ReCreateConfig", ProgramFile("syreza.exe.config"))
+        board.Close()
+        Assert.Null(Runner.InNewStart(GetType(StartTests), "WrongOrEmptyKeyKeepsTheFreewareRelease"))
+    End Sub
+
+    Public Sub WrongOrEmptyKeyKeepsTheFreewareRelease()
+        Dim emptyKeptOpen As Boolean
+        WhenShown(Of frmInputBox)(
+            Sub(f)
+                Member(f, "btnOK").PerformClick()
+                emptyKeptOpen = f.Visible
+                Member(f, "tbxInput").Text = "SYREZA-0000"
+                Member(f, "btnOK").PerformClick()
+            End Sub)
+        Dim board As frmGBSqr54 = OpenBoard()
+        Assert.True(emptyKeptOpen)
+        Assert.True(CBool(Member(board, "ReleaseIsFreeware")))
+        Assert.Equal("F R E E W A R E   R E L E A S E", Member(board, "lblRemarks").Text)
+    End Sub
+
+    <Test>
+    Public Sub BestTimeShowsTheSavedEntriesOfItsLevel()
+        OpenBoard()
+        Dim log As New XmlDocument
+        log.Load(ProgramFile("save/BestTime.log"))
+        Assert.Equal(40, log.SelectNodes("//*[@Name='']").Count)
+
+        Dim first As XmlElement = CType(log.SelectSingleNode("/BestTime/ExtremeSquare/Extreme[@Rank='1']"), XmlElement)
+        first.SetAttribute("Name", "Ann")
+        first.SetAttribute("Time", "0.1:2:3")
+        first.SetAttribute("Moves", "321")
+        first.SetAttribute("Image", "Syreza Square Diced")
+        log.Save(ProgramFile("save/BestTime.log"))
+        BestTime.ReadData()
+
+        Dim list As New frmBestTime With {.Level = "Extreme Square"}
+        WhenShown(Of frmBestTime)(
+            Sub(f)
+                Assert.True(Member(f, "pnlExtremeTabs").Visible)
+                Assert.False(Member(f, "pnlSimpleTabs").Visible)
+                Assert.Equal("Ann", Member(f, "lblN1").Text)
+                Assert.Equal("0.1:2:3", Member(f, "lblT1").Text)
+                Assert.Equal("321", Member(f, "lblM1").Text)
+                Assert.Equal("", Member(f, "lblN2").Text)
+                Member(f, "btnClose").PerformClick()
+            End Sub)
+        list.ShowDialog()
+    End Sub
+
+End Class
