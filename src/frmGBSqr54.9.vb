@@ -482,6 +482,7 @@ Partial Public Class frmGBSqr54
                 RotatePieces()
             Next i
             ShufflingIsActive = False
+            HideProgressbar()
         End If
 
         ' The shuffle stays in sMove for the solve; the player's own moves, undo and redo start
