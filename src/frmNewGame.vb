@@ -314,10 +314,10 @@ Public Class frmNewGame
 
             'Retrieve image index to load and display the selected image
             strImageFullname = strFileFullname(lvItem.ImageIndex)
-            ' ListViewItem.ToString gives "ListViewItem: {text}", and this extracts the text. For
-            ' "ListViewItem: {Abc}" the length is 19 and "{" is at 14, so the start is 16 and the
-            ' length is 3.
-            strImageName = Mid(lvItem.ToString, lvItem.ToString.IndexOf("{") + 2, lvItem.ToString.Length - lvItem.ToString.IndexOf("{") - 2)
+            ' The item's text is the picture's name. Mono's ListViewItem.ToString gives
+            ' "ListViewItem: text", without the braces of "ListViewItem: {text}", so the name is
+            ' taken from Text.
+            strImageName = lvItem.Text
             ' If the load fails, the previous image and selection flags stay as they were.
             Dim tempImgOpen As Image = imgOpen
             Try

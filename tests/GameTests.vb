@@ -33,15 +33,6 @@ Public Class GameTests
         Return s
     End Function
 
-    ''' <summary>
-    ''' The mouse moves onto the piece at position p and clicks it.
-    ''' </summary>
-    Private Sub Click(ByVal p As Integer, ByVal button As MouseButtons)
-        Dim piece As Object = frmGBSqr54.pc(frmGBSqr54.pos(p).PcNo).Obj
-        CallMember(piece, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 1, 1, 0))
-        CallMember(piece, "OnMouseUp", New MouseEventArgs(button, 1, 1, 1, 0))
-    End Sub
-
     <Test>
     Public Sub ShuffleStartsNothingOnceExpiredAndBehindItStartsAGame()
         Dim board As frmGBSqr54 = OpenBoard()

@@ -59,6 +59,15 @@ Public Module Helpers
     End Sub
 
     ''' <summary>
+    ''' The mouse moves onto the piece at position p of the board and clicks it.
+    ''' </summary>
+    Public Sub Click(ByVal p As Integer, ByVal button As MouseButtons)
+        Dim piece As Object = frmGBSqr54.pc(frmGBSqr54.pos(p).PcNo).Obj
+        CallMember(piece, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 1, 1, 0))
+        CallMember(piece, "OnMouseUp", New MouseEventArgs(button, 1, 1, 1, 0))
+    End Sub
+
+    ''' <summary>
     ''' A board as the menu opens it, shown without blocking.
     ''' </summary>
     Public Function OpenBoard() As frmGBSqr54
