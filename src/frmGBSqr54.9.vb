@@ -500,6 +500,8 @@ Partial Public Class frmGBSqr54
         TimerSq.Start()
         ShowGameStatus()
         UpdateButtonsStatus()
+        ' The shuffle leaves the mover hidden; while playing it frames the block under the mouse.
+        ShowMover()
     End Sub
 
 

@@ -53,6 +53,7 @@ Public Class GameTests
         Assert.False(Member(board, "btnUndo").Enabled Or Member(board, "btnRedo").Enabled)
         Assert.True(Member(board, "btnSolve").Visible And Not Member(board, "btnShuffle").Visible)
         Assert.True(Member(board, "TimerSq").Enabled)
+        Assert.True(Member(board, "pcMN").Visible And Member(board, "pcME").Visible)
         Dim shuffle As frmGBSqr54.GameMoves() = CType(Member(board, "sMove"), frmGBSqr54.GameMoves())
         Assert.All(shuffle.Skip(1), Sub(m) Assert.InRange(m.PosNo, 1, 54))
         Assert.True(CSng(Member(board, "pCompletion")) < 100)
