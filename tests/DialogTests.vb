@@ -47,6 +47,37 @@ Public Class DialogTests
     End Sub
 
     <Test>
+    Public Sub APortraitTwinThatIsMissingKeepsTheLandscapePicture()
+        Dim twin As String = ProgramFile("graphics/images/Square/Syreza Square Rainbow Portrait._pn")
+        File.Move(twin, twin & ".away")
+        Try
+            Dim told As String = Nothing
+            WhenShown(Of frmNewGame)(
+                Sub(f)
+                    CallMember(Member(f, "lblImageTabButton"), "OnClick", EventArgs.Empty)
+                    Dim view As ListView = Member(f, "ListViewImages")
+                    view.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Syreza Square Rainbow").Selected = True
+                    CallMember(view, "OnItemActivate", EventArgs.Empty)
+                    WhenShown(Of frmMsgBox)(Sub(m)
+                                                told = Member(m, "lblMsg").Text
+                                                Member(m, "btnOK").PerformClick()
+                                            End Sub)
+                    Member(f, "rbtPortrait").Checked = True
+                    Assert.True(Member(f, "rbtLandscape").Checked)
+                    Assert.Equal("Syreza Square Rainbow", Member(f, "lblImageName").Text)
+                    Member(f, "btnOK").PerformClick()
+                End Sub)
+            Dim board As frmGBSqr54 = OpenBoard()
+            Member(board, "btnNewGame").PerformClick()
+            Assert.Contains("Cannot change the orientation", told)
+            Assert.Equal("Syreza Square Rainbow", Member(board, "lblImageName").Text)
+            Assert.True(CBool(Member(board, "ImageIsLandscape")))
+        Finally
+            File.Move(twin & ".away", twin)
+        End Try
+    End Sub
+
+    <Test>
     Public Sub ThemesLoadTheirTexturesTexturedOffAndRestoreClearThem()
         Dim board As frmGBSqr54 = OpenBoard()
         WhenShown(Of frmOptions)(

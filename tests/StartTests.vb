@@ -108,4 +108,38 @@ Public Class StartTests
         list.ShowDialog()
     End Sub
 
+    ''' <summary>
+    ''' A finish in the Standard list; name is typed at the prompt when it ranks.
+    ''' </summary>
+    Private Function Finish(ByVal seconds As Integer, ByVal moves As Integer, ByVal name As String) As Boolean
+        BestTime.Player.TimeSpan = TimeSpan.FromSeconds(seconds)
+        BestTime.Player.Moves = moves
+        BestTime.Player.Image = "Syreza Square"
+        If name IsNot Nothing Then
+            WhenShown(Of frmInputBox)(Sub(f)
+                                          Member(f, "tbxInput").Text = name
+                                          Member(f, "btnOK").PerformClick()
+                                      End Sub)
+        End If
+        Return BestTime.IsTopTen("Standard Square", "")
+    End Function
+
+    <Test>
+    Public Sub BestTimeRanksByTimeThenByMovesAndKeepsTen()
+        OpenBoard()
+        For i As Integer = 1 To 10
+            Assert.True(Finish(i * 100, 10, "P" & i))
+        Next
+        ' An equal time ranks above with fewer moves and below with as many or more.
+        Assert.True(Finish(1000, 5, "Fewer"))
+        Assert.Equal("Fewer", BestTime.Standard(10).Name)
+        Assert.False(Finish(1000, 5, Nothing))
+        Assert.False(Finish(2000, 1, Nothing))
+        Assert.True(Finish(150, 10, "Quick"))
+        Assert.Equal({"P1", "Quick", "P2", "P3", "P4", "P5", "P6", "P7", "P8", "P9"},
+                     BestTime.Standard.Skip(1).Select(Function(e) e.Name).ToArray())
+        Assert.Contains("<Standard Rank=""2"" Name=""Quick"" Time=""0.0:2:30"" Moves=""10"" Image=""Syreza Square"" />",
+                        File.ReadAllText(ProgramFile("save/BestTime.log")))
+    End Sub
+
 End Class
