@@ -56,6 +56,7 @@ Public Class DialogTests
                 Sub(f)
                     CallMember(Member(f, "lblImageTabButton"), "OnClick", EventArgs.Empty)
                     Dim view As ListView = Member(f, "ListViewImages")
+                    Assert.Equal(6, view.Items.Count)
                     view.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Syreza Square Rainbow").Selected = True
                     CallMember(view, "OnItemActivate", EventArgs.Empty)
                     WhenShown(Of frmMsgBox)(Sub(m)
