@@ -61,7 +61,6 @@ Partial Class frmLoadGame
         '
         Me.btnLoad.BackColor = System.Drawing.Color.Teal
         Me.btnLoad.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnLoad.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.btnLoad.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnLoad.Font = New System.Drawing.Font("Comic Sans MS", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnLoad.ForeColor = System.Drawing.Color.White

@@ -5,7 +5,7 @@ Public Class frmLoadGame
     Public SavePath As String
 
     ''' <summary>
-    ''' btnLoad clears this to veto the close that its OK DialogResult starts; Closing cancels that
+    ''' btnLoad clears this to veto the close that its OK DialogResult then starts; Closing cancels that
     ''' one close and resets it.
     ''' </summary>
     Private OKToExit As Boolean = True
@@ -53,8 +53,8 @@ Public Class frmLoadGame
     End Sub
 
     Private Sub btnLoad_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLoad.Click
-        ' Click runs before the DialogResult closes the form, so clearing OKToExit here keeps the
-        ' dialog open. With an empty list it stays open with no message.
+        ' The checks run before the DialogResult set below closes the form, so clearing OKToExit
+        ' here keeps the dialog open. With an empty list it stays open with no message.
         If ListBoxGame.Items.Count > 0 And tbxFilename.Text.Length = 0 Then
             Dim MsgB As New frmMsgBox
             MsgB.MsgBox("Load Game", "Please select a filename from the list of saved games.")
@@ -63,6 +63,7 @@ Public Class frmLoadGame
         If ListBoxGame.Items.Count = 0 Then
             OKToExit = False
         End If
+        Me.DialogResult = DialogResult.OK
     End Sub
 
     Private Sub ListBoxGame_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) _

@@ -316,7 +316,6 @@ Partial Class frmNewGame
         '
         Me.btnOtherImages.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.btnOtherImages.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnOtherImages.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.btnOtherImages.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnOtherImages.Font = New System.Drawing.Font("Comic Sans MS", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnOtherImages.ForeColor = System.Drawing.Color.White

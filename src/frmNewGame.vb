@@ -124,8 +124,8 @@ Public Class frmNewGame
     End Sub
 
     Private Sub frmNewGameImage_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        ' btnOtherImages has DialogResult OK, which would close the form after its click. Its
-        ' handler clears OKToExit, so exactly one close is cancelled here and the flag is reset.
+        ' btnOtherImages sets DialogResult OK at the end of its click, which would close the form.
+        ' Its handler clears OKToExit, so exactly one close is cancelled here and the flag is reset.
         If OKToExit = False Then
             OKToExit = True
             e.Cancel = True
@@ -392,6 +392,7 @@ Public Class frmNewGame
             End If
         End Try
         Me.Cursor = Cursors.Default
+        Me.DialogResult = DialogResult.OK
     End Sub
 
     Private Sub DisplayFreewareMessageReOtherImages()

@@ -63,7 +63,6 @@ Partial Class frmSaveGame
         '
         Me.btnSave.BackColor = System.Drawing.Color.Teal
         Me.btnSave.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnSave.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.btnSave.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnSave.Font = New System.Drawing.Font("Comic Sans MS", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnSave.ForeColor = System.Drawing.Color.White

@@ -90,11 +90,12 @@ Public Class frmSaveGame
 #Region "Button event procedures"
 
     ''' <summary>
-    ''' btnSave has DialogResult OK, so the form tries to close after this. OKToExit decides whether
-    ''' that close goes ahead.
+    ''' SaveGame decides first; setting the DialogResult OK then tries to close the form, and
+    ''' OKToExit decides whether that close goes ahead.
     ''' </summary>
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         SaveGame()
+        Me.DialogResult = DialogResult.OK
     End Sub
 
     Private Sub SaveGame()

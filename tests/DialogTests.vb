@@ -15,26 +15,33 @@ Public Class DialogTests
         Try
             Dim board As frmGBSqr54 = OpenBoard()
             Dim listed As String() = Nothing
-            Dim askedBeforeExtreme As Boolean
+            Dim askedBeforeExtreme, keptOpen As Boolean
             WhenShown(Of frmNewGame)(
                 Sub(f)
-                    WhenShown(Of frmAskBox)(Sub(a)
-                                                askedBeforeExtreme = True
-                                                Member(a, "btnYes").PerformClick()
-                                            End Sub)
-                    f.rbtSq54Pc16.Checked = True
                     CallMember(Member(f, "lblImageTabButton"), "OnClick", EventArgs.Empty)
-                    Dim view As ListView = Member(f, "ListViewImages")
-                    listed = view.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).OrderBy(Function(t) t).ToArray()
-                    view.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Syreza Square Diced").Selected = True
-                    CallMember(view, "OnItemActivate", EventArgs.Empty)
-                    Assert.Equal("Syreza Square Diced", Member(f, "lblImageName").Text)
-                    Assert.True(Member(f, "rbtLandscape").Checked)
-                    Member(f, "rbtPortrait").Checked = True
-                    Assert.Equal("Syreza Square Diced Portrait", Member(f, "lblImageName").Text)
-                    Member(f, "btnOK").PerformClick()
+                    ' Other Images, its file dialog cancelled, leaves New Game open.
+                    WhenShown(Function(d) d.GetType().Name = "DialogForm", Sub(d) d.Close())
+                    Member(f, "btnOtherImages").PerformClick()
+                    Later(Sub()
+                              keptOpen = f.Visible
+                              WhenShown(Of frmAskBox)(Sub(a)
+                                                          askedBeforeExtreme = True
+                                                          Member(a, "btnYes").PerformClick()
+                                                      End Sub)
+                              f.rbtSq54Pc16.Checked = True
+                              Dim view As ListView = Member(f, "ListViewImages")
+                              listed = view.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).OrderBy(Function(t) t).ToArray()
+                              view.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Syreza Square Diced").Selected = True
+                              CallMember(view, "OnItemActivate", EventArgs.Empty)
+                              Assert.Equal("Syreza Square Diced", Member(f, "lblImageName").Text)
+                              Assert.True(Member(f, "rbtLandscape").Checked)
+                              Member(f, "rbtPortrait").Checked = True
+                              Assert.Equal("Syreza Square Diced Portrait", Member(f, "lblImageName").Text)
+                              Member(f, "btnOK").PerformClick()
+                          End Sub)
                 End Sub)
             Member(board, "btnNewGame").PerformClick()
+            Assert.True(keptOpen)
             Assert.Equal({"Syreza Square", "Syreza Square Diced", "Syreza Square Framed", "Syreza Square Numbered", "Syreza Square Rainbow"}, listed)
             Assert.True(askedBeforeExtreme)
             Assert.Equal("Extreme Square", Member(board, "lblShape").Text)

@@ -253,55 +253,66 @@ Public Class GameTests
     Public Sub SaveRefusesAnEmptyNameAndAsksBeforeReplacing()
         Dim board As frmGBSqr54 = OpenBoard()
         CallMember(board, "StartGame", True)
-        Dim emptyKeptOpen, asked, keptOpen As Boolean
-        WhenShown(Of frmSaveGame)(Sub(f)
-                                      Member(f, "tbxFilename").Text = ""
-                                      Member(f, "btnSave").PerformClick()
-                                      emptyKeptOpen = f.Visible
-                                      Member(f, "tbxFilename").Text = "Mine"
-                                      Member(f, "btnSave").PerformClick()
-                                  End Sub)
-        Member(board, "btnSave").PerformClick()
-        Assert.True(emptyKeptOpen)
-        Dim first As Date = File.GetLastWriteTime(ProgramFile("save/Mine.jzl"))
-
-        CallMember(board, "StartGame", True)
-        WhenShown(Of frmSaveGame)(Sub(f)
-                                      Member(f, "tbxFilename").Text = "Mine"
-                                      WhenShown(Of frmAskBox)(Sub(a)
-                                                                  asked = Member(a, "lblMsg").Text.StartsWith("Mine already exists.")
-                                                                  Member(a, "btnNo").PerformClick()
-                                                              End Sub)
-                                      Member(f, "btnSave").PerformClick()
-                                      keptOpen = f.Visible
-                                      Member(f, "btnCancel").PerformClick()
-                                  End Sub)
-        Member(board, "btnSave").PerformClick()
-        Assert.True(asked)
-        Assert.True(keptOpen)
-        Assert.Equal(first, File.GetLastWriteTime(ProgramFile("save/Mine.jzl")))
-        Assert.True(CBool(Member(board, "SqIsPlaying")))
+        File.WriteAllText(ProgramFile("save/Mine.jzl"), "kept")
+        For Each name As String In {"", "Mine"}
+            Dim asked As Boolean = False, keptOpen As Boolean = False
+            WhenShown(Of frmSaveGame)(Sub(f)
+                                          Member(f, "tbxFilename").Text = name
+                                          If name <> "" Then WhenShown(Of frmAskBox)(Sub(a)
+                                                                                         asked = Member(a, "lblMsg").Text.StartsWith("Mine already exists.")
+                                                                                         Member(a, "btnNo").PerformClick()
+                                                                                     End Sub)
+                                          Member(f, "btnSave").PerformClick()
+                                          Later(Sub()
+                                                    keptOpen = f.Visible
+                                                    Member(f, "btnCancel").PerformClick()
+                                                End Sub)
+                                      End Sub)
+            Member(board, "btnSave").PerformClick()
+            Assert.True(keptOpen)
+            Assert.Equal(name <> "", asked)
+            Assert.True(CBool(Member(board, "SqIsPlaying")))
+        Next
+        Assert.False(File.Exists(ProgramFile("save/.jzl")))
+        Assert.Equal("kept", File.ReadAllText(ProgramFile("save/Mine.jzl")))
     End Sub
 
     <Test>
-    Public Sub LoadGameDeletesOneOrAllAfterConfirmation()
+    Public Sub LoadGameAsksForAGameAndDeletesOneOrAllAfterConfirmation()
         Dim board As frmGBSqr54 = OpenBoard()
         CallMember(board, "StartGame", True)
         For Each name As String In {"One", "Two", "Three"}
             CallMember(board, "SaveGame", ProgramFile("save/" & name & ".jzl"))
         Next
+        Dim told As String = Nothing
+        Dim keptOpen, errorShown As Boolean
         Dim left As Integer
+        WhenShown(Function(f) f.GetType().Name = "MessageBoxForm", Sub(f)
+                                                                         errorShown = True
+                                                                         f.Close()
+                                                                     End Sub)
         WhenShown(Of frmLoadGame)(
             Sub(f)
-                Member(f, "ListBoxGame").SelectedItem = "Two"
-                WhenShown(Of frmAskBox)(Sub(a) Member(a, "btnYes").PerformClick())
-                Member(f, "btnDelete").PerformClick()
-                left = Member(f, "ListBoxGame").Items.Count
-                WhenShown(Of frmAskBox)(Sub(a) Member(a, "btnYes").PerformClick())
-                Member(f, "btnDeleteAll").PerformClick()
-                Member(f, "btnCancel").PerformClick()
+                WhenShown(Of frmMsgBox)(Sub(m)
+                                            told = Member(m, "lblMsg").Text
+                                            Member(m, "btnOK").PerformClick()
+                                        End Sub)
+                Member(f, "btnLoad").PerformClick()
+                Later(Sub()
+                          keptOpen = f.Visible
+                          Member(f, "ListBoxGame").SelectedItem = "Two"
+                          WhenShown(Of frmAskBox)(Sub(a) Member(a, "btnYes").PerformClick())
+                          Member(f, "btnDelete").PerformClick()
+                          left = Member(f, "ListBoxGame").Items.Count
+                          WhenShown(Of frmAskBox)(Sub(a) Member(a, "btnYes").PerformClick())
+                          Member(f, "btnDeleteAll").PerformClick()
+                          Member(f, "btnCancel").PerformClick()
+                      End Sub)
             End Sub)
         CallMember(board, "SelectLoadGame")
+        Assert.Equal("Please select a filename from the list of saved games.", told)
+        Assert.True(keptOpen)
+        Assert.False(errorShown)
         Assert.Equal(2, left)
         Assert.Empty(Directory.GetFiles(ProgramFile("save"), "*.jzl"))
     End Sub

@@ -33,15 +33,36 @@ Public Module Helpers
     ''' Once a form of type T shows, answer runs on it from inside its message loop.
     ''' </summary>
     Public Sub WhenShown(Of T As Form)(ByVal answer As Action(Of T))
+        WhenShown(Function(f) TypeOf f Is T, Sub(f) answer(CType(f, T)))
+    End Sub
+
+    ''' <summary>
+    ''' Once a form that fits shows, answer runs on it from inside its message loop; for the forms
+    ''' of Mono's own message box and file dialog, whose types are not public.
+    ''' </summary>
+    Public Sub WhenShown(ByVal fits As Func(Of Form, Boolean), ByVal answer As Action(Of Form))
         Dim tick As New Timer With {.Interval = 50}
         AddHandler tick.Tick, Sub()
                                   For Each f As Form In Application.OpenForms
-                                      If TypeOf f Is T AndAlso f.Visible Then
+                                      If fits(f) AndAlso f.Visible Then
                                           tick.Stop()
-                                          answer(CType(f, T))
+                                          answer(f)
                                           Exit For
                                       End If
                                   Next
+                              End Sub
+        tick.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Runs check once, on a later tick of the message loop that runs then: after a click in a
+    ''' dialog, only a dialog that stayed open still runs its loop.
+    ''' </summary>
+    Public Sub Later(ByVal check As Action)
+        Dim tick As New Timer With {.Interval = 200}
+        AddHandler tick.Tick, Sub()
+                                  tick.Stop()
+                                  check()
                               End Sub
         tick.Start()
     End Sub
