@@ -5,8 +5,8 @@ Public Class frmLoadGame
     Public SavePath As String
 
     ''' <summary>
-    ''' btnLoad clears this to veto the close that its OK DialogResult then starts; Closing cancels that
-    ''' one close and resets it.
+    ''' btnLoad clears this to veto the close that the OK DialogResult it then sets starts; Closing
+    ''' cancels that one close and resets it.
     ''' </summary>
     Private OKToExit As Boolean = True
 
