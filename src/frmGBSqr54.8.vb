@@ -279,9 +279,6 @@ Partial Public Class frmGBSqr54
     Private Sub Rotate16Pcs(ByVal PosNo As Integer, ByVal IsClockwise As Boolean)
         Dim ColNo As Integer
         Dim RowNo As Integer
-        Dim MyPos(15) As Integer
-        Dim MyPcNo(15) As Integer
-        Dim r, c, n As Integer
 
         ' The block's left column: columns 1 and 2 pin it to the edge, the last column takes the
         ' last four, and any other column has two columns to its left.
@@ -304,34 +301,7 @@ Partial Public Class frmGBSqr54
                 RowNo = pos(PosNo).Row - 2
         End Select
 
-        ' Squares are taken in row order, and every piece number is read before anything moves.
-        For r = 0 To 3
-            For c = 0 To 3
-                MyPos(r * 4 + c) = (RowNo - 1 + r) * nCols + ColNo + c
-                MyPcNo(r * 4 + c) = pos(MyPos(r * 4 + c)).PcNo
-            Next
-        Next
-
-        ' Clockwise, the piece at row r and column c goes to row c and column 3 - r; anticlockwise,
-        ' to row 3 - c and column r. Each piece turns its picture and angle the same way.
-        For r = 0 To 3
-            For c = 0 To 3
-                n = MyPcNo(r * 4 + c)
-                If IsClockwise Then
-                    pc(n).Pos = MyPos(c * 4 + 3 - r)
-                    pc(n).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate90FlipNone)
-                Else
-                    pc(n).Pos = MyPos((3 - c) * 4 + r)
-                    pc(n).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate270FlipNone)
-                End If
-                pc(n).Obj.Location = New Point(pos(pc(n).Pos).X, pos(pc(n).Pos).Y)
-                pc(n).Row = pos(pc(n).Pos).Row
-                pc(n).Col = pos(pc(n).Pos).Col
-                pc(n).Deg = CalcDeg(n, IsClockwise)
-                pos(pc(n).Pos).PcNo = n
-            Next
-        Next
-
+        RotateBlock(RowNo, ColNo, 4, IsClockwise)
     End Sub
 
     ''' <summary>
@@ -341,9 +311,6 @@ Partial Public Class frmGBSqr54
     Private Sub Rotate25Pcs(ByVal PosNo As Integer, ByVal IsClockwise As Boolean)
         Dim ColNo As Integer
         Dim RowNo As Integer
-        Dim MyPos(24) As Integer
-        Dim MyPcNo(24) As Integer
-        Dim r, c, n As Integer
 
         ' Columns 1 to 3 pin the block to the edge, the last column takes the last five, and any
         ' other column has three columns to its left.
@@ -365,23 +332,37 @@ Partial Public Class frmGBSqr54
                 RowNo = pos(PosNo).Row - 3
         End Select
 
-        For r = 0 To 4
-            For c = 0 To 4
-                MyPos(r * 5 + c) = (RowNo - 1 + r) * nCols + ColNo + c
-                MyPcNo(r * 5 + c) = pos(MyPos(r * 5 + c)).PcNo
+        RotateBlock(RowNo, ColNo, 5, IsClockwise)
+    End Sub
+
+    ''' <summary>
+    ''' Turns the Size-by-Size block whose top left square is at RowNo and ColNo a quarter turn.
+    ''' </summary>
+    Private Sub RotateBlock(ByVal RowNo As Integer, ByVal ColNo As Integer, ByVal Size As Integer, ByVal IsClockwise As Boolean)
+        Dim MyPos(Size * Size - 1) As Integer
+        Dim MyPcNo(Size * Size - 1) As Integer
+        Dim r, c, n As Integer
+        Dim last As Integer = Size - 1
+
+        ' Squares are taken in row order, and every piece number is read before anything moves.
+        For r = 0 To last
+            For c = 0 To last
+                MyPos(r * Size + c) = (RowNo - 1 + r) * nCols + ColNo + c
+                MyPcNo(r * Size + c) = pos(MyPos(r * Size + c)).PcNo
             Next
         Next
 
-        ' Clockwise, row r and column c go to row c and column 4 - r; anticlockwise, to row 4 - c
-        ' and column r.
-        For r = 0 To 4
-            For c = 0 To 4
-                n = MyPcNo(r * 5 + c)
+        ' Clockwise, the piece at row r and column c goes to row c and column last - r;
+        ' anticlockwise, to row last - c and column r. Each piece turns its picture and angle the
+        ' same way.
+        For r = 0 To last
+            For c = 0 To last
+                n = MyPcNo(r * Size + c)
                 If IsClockwise Then
-                    pc(n).Pos = MyPos(c * 5 + 4 - r)
+                    pc(n).Pos = MyPos(c * Size + last - r)
                     pc(n).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate90FlipNone)
                 Else
-                    pc(n).Pos = MyPos((4 - c) * 5 + r)
+                    pc(n).Pos = MyPos((last - c) * Size + r)
                     pc(n).Obj.Image.RotateFlip(Drawing.RotateFlipType.Rotate270FlipNone)
                 End If
                 pc(n).Obj.Location = New Point(pos(pc(n).Pos).X, pos(pc(n).Pos).Y)
@@ -391,7 +372,6 @@ Partial Public Class frmGBSqr54
                 pos(pc(n).Pos).PcNo = n
             Next
         Next
-
     End Sub
 
 #End Region
