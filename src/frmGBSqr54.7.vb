@@ -118,6 +118,15 @@ Partial Public Class frmGBSqr54
 #End Region
 
 #Region "Rotations"
+    ''' <summary>
+    ''' Repaints the board and its pieces. .NET's Refresh reaches every control inside the form;
+    ''' Mono's only the form's own, one level down, so not the pieces in pnlImage in pnlBorder.
+    ''' </summary>
+    Public Overrides Sub Refresh()
+        MyBase.Refresh()
+        pnlImage.Refresh()
+    End Sub
+
     Private Sub RotatePieces()
         ' Clicks are ignored unless a game is running.
         If SqIsPlaying = False Then Exit Sub

@@ -33,6 +33,32 @@ Public Class GameTests
         Return s
     End Function
 
+    ''' <summary>
+    ''' Runs act between two spells of the message loop and counts the pieces that act turned
+    ''' whose whole area did not paint again.
+    ''' </summary>
+    Private Function UnpaintedTurns(ByVal act As Action) As Integer
+        Dim settled As Date = Now.AddMilliseconds(300)
+        Pump(Function() Now > settled)
+        Dim left(54) As Region, deg(54) As Integer
+        Dim paints(54) As PaintEventHandler
+        For i As Integer = 1 To 54
+            Dim area As New Region(CType(frmGBSqr54.pc(i).Obj, Control).ClientRectangle)
+            left(i) = area
+            deg(i) = frmGBSqr54.pc(i).Deg
+            paints(i) = Sub(s, e) area.Exclude(e.ClipRectangle)
+            AddHandler CType(frmGBSqr54.pc(i).Obj, Control).Paint, paints(i)
+        Next
+        act()
+        settled = Now.AddMilliseconds(300)
+        Pump(Function() Now > settled)
+        For i As Integer = 1 To 54
+            RemoveHandler CType(frmGBSqr54.pc(i).Obj, Control).Paint, paints(i)
+        Next
+        Return Enumerable.Range(1, 54).Count(Function(i) deg(i) <> frmGBSqr54.pc(i).Deg AndAlso
+                                                 left(i).GetRegionScans(New Drawing2D.Matrix).Length > 0)
+    End Function
+
     <Test>
     Public Sub ShuffleStartsNothingOnceExpiredAndBehindItStartsAGame()
         Dim board As frmGBSqr54 = OpenBoard()
@@ -107,13 +133,14 @@ Public Class GameTests
     Public Sub UndoAndRedoStepThroughTheMoves()
         Dim board As frmGBSqr54 = SolvedGame(frmGBSqr54.Sq54Pc9)
         Dim start As String() = Layout()
-        Click(20, MouseButtons.Left)
+        ' Every turned piece shows its new picture at once.
+        Assert.Equal(0, UnpaintedTurns(Sub() Click(20, MouseButtons.Left)))
         Dim first As String() = Layout()
         Click(33, MouseButtons.Right)
         Dim second As String() = Layout()
         Assert.True(Member(board, "btnUndo").Enabled And Not Member(board, "btnRedo").Enabled)
 
-        Member(board, "btnUndo").PerformClick()
+        Assert.Equal(0, UnpaintedTurns(Sub() Member(board, "btnUndo").PerformClick()))
         Assert.Equal(first, Layout())
         Member(board, "btnUndo").PerformClick()
         Assert.Equal(start, Layout())
