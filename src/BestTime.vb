@@ -25,7 +25,9 @@ Public Class BestTime
 
     Public Shared BTFilename As String = frmSelectPuzzle.strSavePath & "BestTime.log"
 
-    Public Shared Player As BT
+    ' Name starts empty, so a first record whose name prompt is not closed with OK is saved with
+    ' no name.
+    Public Shared Player As BT = New BT With {.Name = ""}
 
     ''' <summary>
     ''' Replaces any existing file with empty tables for all four levels.
@@ -298,16 +300,14 @@ Public Class BestTime
                             nRank = i
                             Exit For
                         ' On equal time, fewer moves wins the slot and equal or more moves goes
-                        ' just below it; below slot 10 that is 11, outside the table. If slot 1
-                        ' holds 0.0:0:50 and slot 2 holds 0.0:1:0 with 30 moves, a 1:00 finish
-                        ' ranks 2 with 25 moves and 3 with 35.
+                        ' on to the next slot, as a slower time does. If slot 1 holds 0.0:0:50
+                        ' and slot 2 holds 0.0:1:0 with 30 moves, a 1:00 finish ranks 2 with 25
+                        ' moves and 3 with 35.
                         Case 0
                             If Player.Moves < Simple(i).Moves Then
                                 nRank = i
-                            Else
-                                nRank = i + 1
+                                Exit For
                             End If
-                            Exit For
                     End Select
                 Next
 
@@ -359,10 +359,8 @@ Public Class BestTime
                         Case 0
                             If Player.Moves < Standard(i).Moves Then
                                 nRank = i
-                            Else
-                                nRank = i + 1
+                                Exit For
                             End If
-                            Exit For
                     End Select
                 Next
 
@@ -408,10 +406,8 @@ Public Class BestTime
                         Case 0
                             If Player.Moves < Extreme(i).Moves Then
                                 nRank = i
-                            Else
-                                nRank = i + 1
+                                Exit For
                             End If
-                            Exit For
                     End Select
                 Next
 
@@ -457,10 +453,8 @@ Public Class BestTime
                         Case 0
                             If Player.Moves < Genius(i).Moves Then
                                 nRank = i
-                            Else
-                                nRank = i + 1
+                                Exit For
                             End If
-                            Exit For
                     End Select
                 Next
 
@@ -490,6 +484,7 @@ Public Class BestTime
                     IsTopTen = False
                 End If
         End Select
+        fInputBox.Dispose()
     End Function
     ''' <summary>
     ''' Fields are not zero-padded and milliseconds are dropped. 1 day 2 h 3 min 4.9 s gives

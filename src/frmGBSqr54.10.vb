@@ -154,6 +154,7 @@ Partial Public Class frmGBSqr54
         'Clean Up
         objOptionsForm.Hide()
         ' The dialog is disposed only after its values have been read above.
+        objOptionsForm.picPreview.Image.Dispose()
         objOptionsForm.Dispose()
 
     End Sub
@@ -470,8 +471,7 @@ Partial Public Class frmGBSqr54
 
     ''' <summary>
     ''' Replaces the settings file rather than editing it: deletes any existing file, then writes a
-    ''' new one. Any exception is swallowed, so a failed save leaves no message and possibly no
-    ''' file.
+    ''' new one. A failure is shown to the player and may leave no file.
     ''' </summary>
     Private Sub WriteConfig()
 
@@ -499,6 +499,7 @@ Partial Public Class frmGBSqr54
             ReCreateConfig(currentDir.ToString())
 
         Catch e As Exception
+            MsgBox(e.ToString(), MsgBoxStyle.Exclamation, "Save As Default Settings")
         End Try
 
     End Sub

@@ -87,8 +87,7 @@ Partial Public Class frmGBSqr54
             writer.Flush()
             writer.Close()
         Catch e As Exception
-            ' Failures are only written to the console, and the caller is not told.
-            Console.WriteLine("Exception: {0}", e.ToString())
+            MsgBox(e.ToString(), MsgBoxStyle.Exclamation, "Save As Default Settings")
         Finally
             If Not writer Is Nothing Then writer.Close()
         End Try        ' finally

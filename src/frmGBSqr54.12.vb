@@ -123,9 +123,11 @@ Partial Public Class frmGBSqr54
                     ' The save path is joined directly to the file name, so strSavePath must end
                     ' with a path separator.
                     SaveGame(frmSelectPuzzle.strSavePath & nSvFLG.tbxFilename.Text & ".jzl")
-                    NewGameSelected()
+                    ' A game that could not be saved goes on.
+                    If Not SqIsPlaying Then NewGameSelected()
                 Case Else
                     Me.Refresh()
+                    nSvFLG.Dispose()
                     Exit Sub
             End Select
             nSvFLG.Dispose()
@@ -212,6 +214,9 @@ Partial Public Class frmGBSqr54
             xtw.Close()
         Catch e As Exception
             MsgBox(e.ToString)
+            ' The game goes on, unsaved, and its clock with it.
+            SqIsPlaying = True
+            TimerSq.Start()
         Finally
             If xtw Is Nothing = False Then
                 xtw.Close()
@@ -405,6 +410,7 @@ Partial Public Class frmGBSqr54
         nShowBestTimeFLG = New frmBestTime
         nShowBestTimeFLG.Level = Shape
         nShowBestTimeFLG.ShowDialog()
+        nShowBestTimeFLG.Dispose()
     End Sub
 
     Private Sub ShowProgressBar(ByVal strTitle As String)

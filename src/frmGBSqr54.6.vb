@@ -28,6 +28,8 @@ Partial Public Class frmGBSqr54
             ' Copies the crop area of the scaled image to (0, 0) of the new bitmap, so the piece
             ' starts at its own top-left corner.
             gfx.DrawImage(bmpStandard, imgRectangle, cropArea.X, cropArea.Y, cropArea.Width, cropArea.Height, GraphicsUnit.Pixel)
+            gfx.Dispose()
+            bmpStandard.Dispose()
             Return crpImage
             'function returns the cropped image.
         Catch ex As Exception

@@ -41,7 +41,7 @@ Public Class frmNewGame
     End Sub
 
     Private Sub DefineStartImagesFilenames()
-        dateImgFiles = CDate("5/20/2005 9:00 PM")
+        dateImgFiles = New Date(2005, 5, 20, 21, 0, 0)
 
         strFName(1) = "Syreza Square.png"
         strFName(2) = "Syreza Square Boxed.png"
@@ -282,7 +282,9 @@ Public Class frmNewGame
                             ' The thumbnail and the list item must be added together so that an
                             ' item's index matches its strFileFullname slot. A file that fails to
                             ' load adds neither and does not advance nItem.
-                            ImgLstSyrezaSquare.Images.Add(Image.FromFile(oneFI.FullName).GetThumbnailImage(132, 88, Nothing, Nothing))
+                            Dim imgFull As Image = Image.FromFile(oneFI.FullName)
+                            ImgLstSyrezaSquare.Images.Add(imgFull.GetThumbnailImage(132, 88, Nothing, Nothing))
+                            imgFull.Dispose()
                             ' Drops the 4-character ".png" extension for the display text.
                             ListViewImages.Items.Add(Mid(oneFI.Name, 1, oneFI.Name.Length - 4), nItem)
                             strFileFullname(nItem) = oneFI.FullName.ToString
@@ -312,6 +314,9 @@ Public Class frmNewGame
 
         For Each lvItem In lv
 
+            ' If the load fails, the previous path and name are put back with the image.
+            Dim tempImageFullname As String = strImageFullname
+            Dim tempImageName As String = strImageName
             'Retrieve image index to load and display the selected image
             strImageFullname = strFileFullname(lvItem.ImageIndex)
             ' The item's text is the picture's name. Mono's ListViewItem.ToString gives
@@ -326,6 +331,8 @@ Public Class frmNewGame
                 SyrezaImageNameIsSelected = True
             Catch ex As Exception
                 imgOpen = tempImgOpen
+                strImageFullname = tempImageFullname
+                strImageName = tempImageName
             End Try
 
             ' A square image counts as landscape.
@@ -367,9 +374,9 @@ Public Class frmNewGame
                         imgOpen = Image.FromFile(strSelectedImage)
                         strImageFullname = strSelectedImage
                         Dim fi As New IO.FileInfo(strImageFullname)
-                        ' Drops a 3-letter extension and its dot. For example, "photo.jpg" becomes
+                        ' Drops the extension and its dot. For example, "photo.jpeg" becomes
                         ' "photo".
-                        strImageName = Mid(fi.Name, 1, fi.Name.Length - 4)
+                        strImageName = IO.Path.GetFileNameWithoutExtension(fi.Name)
                         SyrezaImageIsSelected = False
                         SyrezaImageNameIsSelected = False
                         If imgOpen.Width >= imgOpen.Height Then

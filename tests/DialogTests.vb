@@ -12,6 +12,9 @@ Public Class DialogTests
         Dim boxed As String = ProgramFile("graphics/images/Square/Syreza Square Boxed.png")
         Dim released As Date = File.GetLastWriteTime(boxed)
         File.SetLastWriteTime(boxed, Now)
+        ' The day comes first in the dates of this culture.
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
         Try
             Dim board As frmGBSqr54 = OpenBoard()
             Dim listed As String() = Nothing
@@ -49,6 +52,7 @@ Public Class DialogTests
             Assert.False(CBool(Member(board, "ImageIsLandscape")))
             Assert.True(Member(board, "pcPreview").Height > Member(board, "pcPreview").Width)
         Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
             File.SetLastWriteTime(boxed, released)
         End Try
     End Sub

@@ -246,6 +246,15 @@ Public Class GameTests
         Click(40, MouseButtons.Right)
         Click(3, MouseButtons.Left)
         Member(board, "btnUndo").PerformClick()
+        ' A save that cannot be written, into a folder that is not there, leaves the game going.
+        WhenShown(Of frmSaveGame)(Sub(f)
+                                      Member(f, "tbxFilename").Text = "No folder/Game"
+                                      Member(f, "btnSave").PerformClick()
+                                  End Sub)
+        WhenShown(Function(f) f.GetType().Name = "MessageBoxForm", Sub(f) f.Close())
+        Member(board, "btnSave").PerformClick()
+        Assert.True(CBool(Member(board, "SqIsPlaying")))
+        Assert.True(Member(board, "TimerSq").Enabled)
         SetMember(board, "tTimeSpan", TimeSpan.FromSeconds(90))
         Dim saved As String() = Layout()
         Dim offered As String = Nothing

@@ -43,12 +43,31 @@ Public Class StartTests
                 Member(o, "btnOK").PerformClick()
             End Sub)
         Member(board, "btnOptions").PerformClick()
-        board.Close()
         Dim config As String = File.ReadAllText(ProgramFile("syreza.exe.config"))
         Assert.Contains("<add key=""BCForm"" value=""255 0 0 192"" />", config)
         Assert.Contains("<add key=""TrialRelease"" value=""True"" />", config)
 
         Assert.Null(Runner.InNewStart(GetType(StartTests), "BoardHasTheSavedFormColour"))
+
+        ' A settings file that cannot be written again is not passed over in silence.
+        File.Delete(ProgramFile("syreza.exe.config"))
+        Directory.CreateDirectory(ProgramFile("syreza.exe.config"))
+        Dim told As Boolean
+        WhenShown(Function(f) f.GetType().Name = "MessageBoxForm", Sub(f)
+                                                                         told = True
+                                                                         f.Close()
+                                                                     End Sub)
+        WhenShown(Of frmOptions)(Sub(o)
+                                     Member(o, "chkSave").Checked = True
+                                     Member(o, "btnOK").PerformClick()
+                                 End Sub)
+        Try
+            Member(board, "btnOptions").PerformClick()
+        Finally
+            Directory.Delete(ProgramFile("syreza.exe.config"))
+        End Try
+        Assert.True(told)
+        board.Close()
     End Sub
 
     Public Sub BoardHasTheSavedFormColour()
@@ -127,6 +146,18 @@ Public Class StartTests
     <Test>
     Public Sub BestTimeRanksByTimeThenByMovesAndKeepsTen()
         OpenBoard()
+        ' A first record whose name prompt is closed without OK is saved with no name.
+        WhenShown(Function(f) f.GetType().Name = "MessageBoxForm", Sub(f) f.Close())
+        WhenShown(Of frmInputBox)(Sub(f)
+                                      Member(f, "tbxInput").Text = "Unsaid"
+                                      f.Close()
+                                  End Sub)
+        Assert.True(Finish(50, 10, Nothing))
+        Dim log As New XmlDocument
+        log.Load(ProgramFile("save/BestTime.log"))
+        Assert.Equal("", log.SelectSingleNode("/BestTime/StandardSquare/Standard[@Time='0.0:0:50']/@Name").Value)
+        BestTime.CreateData()
+
         For i As Integer = 1 To 10
             Assert.True(Finish(i * 100, 10, "P" & i))
         Next
