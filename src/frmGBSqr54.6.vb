@@ -325,9 +325,8 @@ Partial Public Class frmGBSqr54
         Dim nh As Integer
         lblShape.Text = Shape
         Dim fi As New System.IO.FileInfo(strImagePathFilename)
-        ' Drops the last four characters, so a three-letter extension and its dot are removed. For
-        ' example, "Lake.jpg" gives "Lake".
-        ImageName = Mid(fi.Name, 1, fi.Name.Length - 4)
+        ' Drops the extension and its dot. For example, "Lake.jpeg" gives "Lake".
+        ImageName = IO.Path.GetFileNameWithoutExtension(fi.Name)
         lblImageName.Text = ImageName
 
         If ImageIsLandscape Then
