@@ -104,11 +104,11 @@ Partial Public Class frmGBSqr54
             ' GetValue throws when a key is missing from the application's appSettings. The catch
             ' then ends the read, and fields assigned so far keep their new values.
             Dim myReader As New System.Configuration.AppSettingsReader()
-            Dim BCForm_Str, BCGameboard_Sr, BCDisplay_Str, BCBorder_Str, BCMover_Str, soundenabled_str, ReleaseIsFreeware_str As String
+            Dim BCForm_Str, BCGameboard_Str, BCDisplay_Str, BCBorder_Str, BCMover_Str, soundenabled_str, ReleaseIsFreeware_str As String
 
             ' Get the colors
             BCForm_Str = myReader.GetValue("BCForm", GetType(System.String))
-            BCGameboard_Sr = myReader.GetValue("BCGameboard", GetType(System.String))
+            BCGameboard_Str = myReader.GetValue("BCGameboard", GetType(System.String))
             BCDisplay_Str = myReader.GetValue("BCDisplay", GetType(System.String))
             BCBorder_Str = myReader.GetValue("BCBorder", GetType(System.String))
             BCMover_Str = myReader.GetValue("BCMover", GetType(System.String))
@@ -122,7 +122,7 @@ Partial Public Class frmGBSqr54
 
             ' Set the colors
             BCForm = System.Drawing.Color.FromArgb(ARGBVal(BCForm_Str, 1), ARGBVal(BCForm_Str, 2), ARGBVal(BCForm_Str, 3), ARGBVal(BCForm_Str, 4))
-            BCGameboard = System.Drawing.Color.FromArgb(ARGBVal(BCGameboard_Sr, 1), ARGBVal(BCGameboard_Sr, 2), ARGBVal(BCGameboard_Sr, 3), ARGBVal(BCGameboard_Sr, 4))
+            BCGameboard = System.Drawing.Color.FromArgb(ARGBVal(BCGameboard_Str, 1), ARGBVal(BCGameboard_Str, 2), ARGBVal(BCGameboard_Str, 3), ARGBVal(BCGameboard_Str, 4))
             BCDisplay = System.Drawing.Color.FromArgb(ARGBVal(BCDisplay_Str, 1), ARGBVal(BCDisplay_Str, 2), ARGBVal(BCDisplay_Str, 3), ARGBVal(BCDisplay_Str, 4))
             BCBorder = System.Drawing.Color.FromArgb(ARGBVal(BCBorder_Str, 1), ARGBVal(BCBorder_Str, 2), ARGBVal(BCBorder_Str, 3), ARGBVal(BCBorder_Str, 4))
             BCMover = System.Drawing.Color.FromArgb(ARGBVal(BCMover_Str, 1), ARGBVal(BCMover_Str, 2), ARGBVal(BCMover_Str, 3), ARGBVal(BCMover_Str, 4))
@@ -163,7 +163,7 @@ Partial Public Class frmGBSqr54
         posFinish = 0
         ' Slots 1 to 3 hold the 0-based indexes of the three separating spaces, and slot 0 is
         ' unused. A fourth space would write to slot 4 and throw IndexOutOfRangeException.
-        Dim strPos(3) As Integer
+        Dim nSpacePos(3) As Integer
         ndx = 1
 
         ' Searching starts at index 1, so a leading space is never taken as a separator. For "255
@@ -172,23 +172,23 @@ Partial Public Class frmGBSqr54
             posFinish = posLength - pctr
             posStart = strARGB.IndexOf(" ", pctr, posFinish)
             If posStart = -1 Then Exit Do
-            strPos(ndx) = posStart
+            nSpacePos(ndx) = posStart
             ndx = ndx + 1
             pctr = posStart + 1
         Loop
 
         Select Case Num
             Case 1
-                ' Mid is 1-based while strPos holds 0-based indexes, so fields 2 to 4 start on the
+                ' Mid is 1-based while nSpacePos holds 0-based indexes, so fields 2 to 4 start on the
                 ' space itself, as in " 0". Val skips that whitespace. An empty string leaves
-                ' strPos at zero, so every field reads as 0.
-                ARGBVal = Val(Mid(strARGB, 1, strPos(1)))
+                ' nSpacePos at zero, so every field reads as 0.
+                ARGBVal = Val(Mid(strARGB, 1, nSpacePos(1)))
             Case 2
-                ARGBVal = Val(Mid(strARGB, strPos(1) + 1, strPos(2) - strPos(1)))
+                ARGBVal = Val(Mid(strARGB, nSpacePos(1) + 1, nSpacePos(2) - nSpacePos(1)))
             Case 3
-                ARGBVal = Val(Mid(strARGB, strPos(2) + 1, strPos(3) - strPos(2)))
+                ARGBVal = Val(Mid(strARGB, nSpacePos(2) + 1, nSpacePos(3) - nSpacePos(2)))
             Case 4
-                ARGBVal = Val(Mid(strARGB, strPos(3) + 1))
+                ARGBVal = Val(Mid(strARGB, nSpacePos(3) + 1))
         End Select
     End Function
     

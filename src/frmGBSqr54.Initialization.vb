@@ -35,7 +35,7 @@ Partial Public Class frmGBSqr54
 		' A confirmation is asked only while a game is in progress; otherwise the form closes at
 		' once.
 		If SqIsPlaying Then
-			If Msg.AskBox("Close Game and Exit", "Cancel existing game and exit?", "", "") = True Then
+			If Ask.AskBox("Close Game and Exit", "Cancel existing game and exit?", "", "") = True Then
 				Refresh()
 				Me.Close()
 			End If

@@ -355,7 +355,7 @@ Partial Public Class frmGBSqr54
     ''' </summary>
     Private Sub btnNewGame_Click(ByVal sender As  System.Object , ByVal e As  System.EventArgs ) Handles btnNewGame.Click
         If SqIsPlaying Then
-            If Msg.AskBox("New Square Game", "Cancel existing game and select a new square game?", "", "" ) = True Then
+            If Ask.AskBox("New Square Game", "Cancel existing game and select a new square game?", "", "" ) = True Then
                 Refresh()
                 ' Playing is cleared before the dialog opens, so the game counts as over even if
                 ' the new-game dialog is then cancelled.
@@ -754,7 +754,7 @@ Partial Public Class frmGBSqr54
     ''' </summary>
     Private Sub btnClose_Click(ByVal sender As  System.Object , ByVal e As  System.EventArgs ) Handles btnClose.Click
         If SqIsPlaying Then
-            If Msg.AskBox("Close", "Cancel and close existing game?", "", "" ) = True Then
+            If Ask.AskBox("Close", "Cancel and close existing game?", "", "" ) = True Then
                 Refresh()
                 SqIsPlaying = False
                 ShowPreviewHidePieces()

@@ -231,7 +231,7 @@ Partial Public Class frmGBSqr54
 
     Private Sub btnLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoad.Click
         If SqIsPlaying Then
-            If Msg.AskBox("Load Game", "Cancel existing game and open a saved game?", "", "") = True Then
+            If Ask.AskBox("Load Game", "Cancel existing game and open a saved game?", "", "") = True Then
                 Me.Refresh()
                 SqIsPlaying = False  'avoid highlighting anymore during mouseover
                 ShowPreviewHidePieces()

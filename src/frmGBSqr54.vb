@@ -262,7 +262,7 @@ Partial Public Class frmGBSqr54
     ''' Both dialog forms, like Sound, are created with this form as field initializers, before
     ''' InitializeComponent runs.
     ''' </summary>
-    Private Msg As New frmAskBox
+    Private Ask As New frmAskBox
     Private Info As New frmMsgBox
     Private intWindowMode As Integer = 1
     Private strBIForm, strBIGameboard, strBIBorder As String

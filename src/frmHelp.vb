@@ -478,7 +478,7 @@ Public Class frmHelp
         pnlHelp2.Focus()
     End Sub
 
-    Private Sub btnH2_06_Click(ByVal seder As System.Object, ByVal e As System.EventArgs) Handles btnH2_06.Click
+    Private Sub btnH2_06_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnH2_06.Click
         If LastH2BtnClk = 6 Then Exit Sub 'button has focus don't do anything
 
         'restore last button clicked

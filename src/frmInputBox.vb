@@ -9,7 +9,7 @@ Public Class frmInputBox
     Public MaxChar As Integer
     Dim OKToExit As Boolean = True
 
-    Private Sub frmMsgBox_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmInputBox_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Beep()
 

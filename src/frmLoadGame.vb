@@ -89,8 +89,8 @@ Public Class frmLoadGame
         Else
             If ListBoxGame.Items.Count = 0 Then Exit Sub
             Try
-                Dim AskPics As New frmAskBox
-                If AskPics.AskBox("Delete Selected Game", _
+                Dim AskBox As New frmAskBox
+                If AskBox.AskBox("Delete Selected Game", _
                    tbxFilename.Text & " will be deleted." & vbCrLf & "Click Confirm to proceed.", _
                    "Confirm", "Cancel") = True Then
                     ' File.Delete fails on read-only files, so attributes are reset first. The

@@ -60,7 +60,7 @@ Partial Public Class frmOptions
     ''' This field is Public even though it sits in the private region, so code outside the form can
     ''' read it and set it. It is Nothing until assigned.
     ''' </summary>
-    Public BStyle As String                     'Background color theme of the Gameboard
+    Public BStyle As String                     'Piece border style: None, Line or Frame
     ''' <summary>
     ''' This path and the two below it are Nothing until assigned, so read them only after they are
     ''' set.

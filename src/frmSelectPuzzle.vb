@@ -48,7 +48,7 @@ Public Class frmSelectPuzzle
     Public Const ValidYearTo As Integer = 2020
     Public strProductActivationCode As String = strProductName
 
-    Private Sub frmSelectGame_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSelectPuzzle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblTitle.Text = strTitle
         lblSubTitle.Text = strDescription
         lblHeader.Text = ""
