@@ -53,15 +53,15 @@ Partial Public Class frmGBSqr54
 
         ' Positions count from 1 in row order. With nCols 5, RowNo 2 and ColNo 3, the block covers
         ' 8 to 10, 13 to 15 and 18 to 20.
-        MyPos(0) = CInt(Math.Floor(((RowNo - 1) * nCols)) + ColNo)
+        MyPos(0) = (RowNo - 1) * nCols + ColNo
         MyPos(1) = MyPos(0) + 1
         MyPos(2) = MyPos(1) + 1
 
-        MyPos(3) = CInt(Math.Floor((RowNo * nCols)) + ColNo)
+        MyPos(3) = RowNo * nCols + ColNo
         MyPos(4) = MyPos(3) + 1
         MyPos(5) = MyPos(4) + 1
 
-        MyPos(6) = CInt(Math.Floor(((RowNo + 1) * nCols)) + ColNo)
+        MyPos(6) = (RowNo + 1) * nCols + ColNo
         MyPos(7) = MyPos(6) + 1
         MyPos(8) = MyPos(7) + 1
 
@@ -84,19 +84,17 @@ Partial Public Class frmGBSqr54
             Dim PcPos As Integer
             Dim PcRow As Integer
             Dim PcCol As Integer
-            Dim PcDeg As Integer
             ' The first corner's place is saved because its values are overwritten before the last
             ' corner in the cycle takes them.
-            X = CInt(pc(MyPcNo(0)).Obj.Location.X)
-            Y = CInt(pc(MyPcNo(0)).Obj.Location.Y)
+            X = pc(MyPcNo(0)).Obj.Location.X
+            Y = pc(MyPcNo(0)).Obj.Location.Y
             PcPos = pc(MyPcNo(0)).Pos
             PcRow = pc(MyPcNo(0)).Row
             PcCol = pc(MyPcNo(0)).Col
-            PcDeg = pc(MyPcNo(0)).Deg
 
             ' Each piece takes the place of the next one in the cycle before that piece moves, so
             ' the values copied are still unchanged.
-            pc(MyPcNo(0)).Obj.Location = New Point(CInt(pc(MyPcNo(2)).Obj.Location.X), CInt(pc(MyPcNo(2)).Obj.Location.Y))
+            pc(MyPcNo(0)).Obj.Location = New Point(pc(MyPcNo(2)).Obj.Location.X, pc(MyPcNo(2)).Obj.Location.Y)
             pc(MyPcNo(0)).Pos = pc(MyPcNo(2)).Pos
             pc(MyPcNo(0)).Row = pc(MyPcNo(2)).Row
             pc(MyPcNo(0)).Col = pc(MyPcNo(2)).Col
@@ -108,7 +106,7 @@ Partial Public Class frmGBSqr54
             ' block names its new piece.
             pos(pc(MyPcNo(0)).Pos).PcNo = MyPcNo(0)
 
-            pc(MyPcNo(2)).Obj.Location = New Point(CInt(pc(MyPcNo(4)).Obj.Location.X), CInt(pc(MyPcNo(4)).Obj.Location.Y))
+            pc(MyPcNo(2)).Obj.Location = New Point(pc(MyPcNo(4)).Obj.Location.X, pc(MyPcNo(4)).Obj.Location.Y)
             pc(MyPcNo(2)).Pos = pc(MyPcNo(4)).Pos
             pc(MyPcNo(2)).Row = pc(MyPcNo(4)).Row
             pc(MyPcNo(2)).Col = pc(MyPcNo(4)).Col
@@ -116,7 +114,7 @@ Partial Public Class frmGBSqr54
             pc(MyPcNo(2)).Deg = CalcDeg(MyPcNo(2), True)
             pos(pc(MyPcNo(2)).Pos).PcNo = MyPcNo(2)
 
-            pc(MyPcNo(4)).Obj.Location = New Point(CInt(pc(MyPcNo(6)).Obj.Location.X), CInt(pc(MyPcNo(6)).Obj.Location.Y))
+            pc(MyPcNo(4)).Obj.Location = New Point(pc(MyPcNo(6)).Obj.Location.X, pc(MyPcNo(6)).Obj.Location.Y)
             pc(MyPcNo(4)).Pos = pc(MyPcNo(6)).Pos
             pc(MyPcNo(4)).Row = pc(MyPcNo(6)).Row
             pc(MyPcNo(4)).Col = pc(MyPcNo(6)).Col
@@ -134,14 +132,13 @@ Partial Public Class frmGBSqr54
 
 
             ' The edge pieces form a second four-step cycle, handled the same way as the corners.
-            X = CInt(pc(MyPcNo(1)).Obj.Location.X)
-            Y = CInt(pc(MyPcNo(1)).Obj.Location.Y)
+            X = pc(MyPcNo(1)).Obj.Location.X
+            Y = pc(MyPcNo(1)).Obj.Location.Y
             PcPos = pc(MyPcNo(1)).Pos
             PcRow = pc(MyPcNo(1)).Row
             PcCol = pc(MyPcNo(1)).Col
-            PcDeg = pc(MyPcNo(1)).Deg
 
-            pc(MyPcNo(1)).Obj.Location = New Point(CInt(pc(MyPcNo(3)).Obj.Location.X), CInt(pc(MyPcNo(3)).Obj.Location.Y))
+            pc(MyPcNo(1)).Obj.Location = New Point(pc(MyPcNo(3)).Obj.Location.X, pc(MyPcNo(3)).Obj.Location.Y)
             pc(MyPcNo(1)).Pos = pc(MyPcNo(3)).Pos
             pc(MyPcNo(1)).Row = pc(MyPcNo(3)).Row
             pc(MyPcNo(1)).Col = pc(MyPcNo(3)).Col
@@ -149,7 +146,7 @@ Partial Public Class frmGBSqr54
             pc(MyPcNo(1)).Deg = CalcDeg(MyPcNo(1), True)
             pos(pc(MyPcNo(1)).Pos).PcNo = MyPcNo(1)
 
-            pc(MyPcNo(3)).Obj.Location = New Point(CInt(pc(MyPcNo(5)).Obj.Location.X), CInt(pc(MyPcNo(5)).Obj.Location.Y))
+            pc(MyPcNo(3)).Obj.Location = New Point(pc(MyPcNo(5)).Obj.Location.X, pc(MyPcNo(5)).Obj.Location.Y)
             pc(MyPcNo(3)).Pos = pc(MyPcNo(5)).Pos
             pc(MyPcNo(3)).Row = pc(MyPcNo(5)).Row
             pc(MyPcNo(3)).Col = pc(MyPcNo(5)).Col
@@ -157,7 +154,7 @@ Partial Public Class frmGBSqr54
             pc(MyPcNo(3)).Deg = CalcDeg(MyPcNo(3), True)
             pos(pc(MyPcNo(3)).Pos).PcNo = MyPcNo(3)
 
-            pc(MyPcNo(5)).Obj.Location = New Point(CInt(pc(MyPcNo(7)).Obj.Location.X), CInt(pc(MyPcNo(7)).Obj.Location.Y))
+            pc(MyPcNo(5)).Obj.Location = New Point(pc(MyPcNo(7)).Obj.Location.X, pc(MyPcNo(7)).Obj.Location.Y)
             pc(MyPcNo(5)).Pos = pc(MyPcNo(7)).Pos
             pc(MyPcNo(5)).Row = pc(MyPcNo(7)).Row
             pc(MyPcNo(5)).Col = pc(MyPcNo(7)).Col
@@ -182,18 +179,16 @@ Partial Public Class frmGBSqr54
             Dim PcPos As Integer
             Dim PcRow As Integer
             Dim PcCol As Integer
-            Dim PcDeg As Integer
-            X = CInt(pc(MyPcNo(0)).Obj.Location.X)
-            Y = CInt(pc(MyPcNo(0)).Obj.Location.Y)
+            X = pc(MyPcNo(0)).Obj.Location.X
+            Y = pc(MyPcNo(0)).Obj.Location.Y
             PcPos = pc(MyPcNo(0)).Pos
             PcRow = pc(MyPcNo(0)).Row
             PcCol = pc(MyPcNo(0)).Col
-            PcDeg = pc(MyPcNo(0)).Deg
 
             ' Anticlockwise runs the same cycles in reverse. The top-left piece goes to
             ' bottom-left, bottom-left to bottom-right, bottom-right to top-right, and top-right
             ' to the saved top-left.
-            pc(MyPcNo(0)).Obj.Location = New Point(CInt(pc(MyPcNo(6)).Obj.Location.X), CInt(pc(MyPcNo(6)).Obj.Location.Y))
+            pc(MyPcNo(0)).Obj.Location = New Point(pc(MyPcNo(6)).Obj.Location.X, pc(MyPcNo(6)).Obj.Location.Y)
             pc(MyPcNo(0)).Pos = pc(MyPcNo(6)).Pos
             pc(MyPcNo(0)).Row = pc(MyPcNo(6)).Row
             pc(MyPcNo(0)).Col = pc(MyPcNo(6)).Col
@@ -202,7 +197,7 @@ Partial Public Class frmGBSqr54
             pc(MyPcNo(0)).Deg = CalcDeg(MyPcNo(0), False)
             pos(pc(MyPcNo(0)).Pos).PcNo = MyPcNo(0)
 
-            pc(MyPcNo(6)).Obj.Location = New Point(CInt(pc(MyPcNo(4)).Obj.Location.X), CInt(pc(MyPcNo(4)).Obj.Location.Y))
+            pc(MyPcNo(6)).Obj.Location = New Point(pc(MyPcNo(4)).Obj.Location.X, pc(MyPcNo(4)).Obj.Location.Y)
             pc(MyPcNo(6)).Pos = pc(MyPcNo(4)).Pos
             pc(MyPcNo(6)).Row = pc(MyPcNo(4)).Row
             pc(MyPcNo(6)).Col = pc(MyPcNo(4)).Col
@@ -210,7 +205,7 @@ Partial Public Class frmGBSqr54
             pc(MyPcNo(6)).Deg = CalcDeg(MyPcNo(6), False)
             pos(pc(MyPcNo(6)).Pos).PcNo = MyPcNo(6)
 
-            pc(MyPcNo(4)).Obj.Location = New Point(CInt(pc(MyPcNo(2)).Obj.Location.X), CInt(pc(MyPcNo(2)).Obj.Location.Y))
+            pc(MyPcNo(4)).Obj.Location = New Point(pc(MyPcNo(2)).Obj.Location.X, pc(MyPcNo(2)).Obj.Location.Y)
             pc(MyPcNo(4)).Pos = pc(MyPcNo(2)).Pos
             pc(MyPcNo(4)).Row = pc(MyPcNo(2)).Row
             pc(MyPcNo(4)).Col = pc(MyPcNo(2)).Col
@@ -228,14 +223,13 @@ Partial Public Class frmGBSqr54
 
             ' The edges reverse the same way: top to left, left to bottom, bottom to right, right
             ' to the saved top.
-            X = CInt(pc(MyPcNo(1)).Obj.Location.X)
-            Y = CInt(pc(MyPcNo(1)).Obj.Location.Y)
+            X = pc(MyPcNo(1)).Obj.Location.X
+            Y = pc(MyPcNo(1)).Obj.Location.Y
             PcPos = pc(MyPcNo(1)).Pos
             PcRow = pc(MyPcNo(1)).Row
             PcCol = pc(MyPcNo(1)).Col
-            PcDeg = pc(MyPcNo(1)).Deg
 
-            pc(MyPcNo(1)).Obj.Location = New Point(CInt(pc(MyPcNo(7)).Obj.Location.X), CInt(pc(MyPcNo(7)).Obj.Location.Y))
+            pc(MyPcNo(1)).Obj.Location = New Point(pc(MyPcNo(7)).Obj.Location.X, pc(MyPcNo(7)).Obj.Location.Y)
             pc(MyPcNo(1)).Pos = pc(MyPcNo(7)).Pos
             pc(MyPcNo(1)).Row = pc(MyPcNo(7)).Row
             pc(MyPcNo(1)).Col = pc(MyPcNo(7)).Col
@@ -243,7 +237,7 @@ Partial Public Class frmGBSqr54
             pc(MyPcNo(1)).Deg = CalcDeg(MyPcNo(1), False)
             pos(pc(MyPcNo(1)).Pos).PcNo = MyPcNo(1)
 
-            pc(MyPcNo(7)).Obj.Location = New Point(CInt(pc(MyPcNo(5)).Obj.Location.X), CInt(pc(MyPcNo(5)).Obj.Location.Y))
+            pc(MyPcNo(7)).Obj.Location = New Point(pc(MyPcNo(5)).Obj.Location.X, pc(MyPcNo(5)).Obj.Location.Y)
             pc(MyPcNo(7)).Pos = pc(MyPcNo(5)).Pos
             pc(MyPcNo(7)).Row = pc(MyPcNo(5)).Row
             pc(MyPcNo(7)).Col = pc(MyPcNo(5)).Col
@@ -251,7 +245,7 @@ Partial Public Class frmGBSqr54
             pc(MyPcNo(7)).Deg = CalcDeg(MyPcNo(7), False)
             pos(pc(MyPcNo(7)).Pos).PcNo = MyPcNo(7)
 
-            pc(MyPcNo(5)).Obj.Location = New Point(CInt(pc(MyPcNo(3)).Obj.Location.X), CInt(pc(MyPcNo(3)).Obj.Location.Y))
+            pc(MyPcNo(5)).Obj.Location = New Point(pc(MyPcNo(3)).Obj.Location.X, pc(MyPcNo(3)).Obj.Location.Y)
             pc(MyPcNo(5)).Pos = pc(MyPcNo(3)).Pos
             pc(MyPcNo(5)).Row = pc(MyPcNo(3)).Row
             pc(MyPcNo(5)).Col = pc(MyPcNo(3)).Col

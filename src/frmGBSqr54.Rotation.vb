@@ -153,7 +153,7 @@ Partial Public Class frmGBSqr54
     End Sub
 
     Private Sub Rotate4Pcs(ByVal PosNo As Integer, ByVal IsClockwise As Boolean)
-        Dim bRow, bCol, RowO, ColO, Pos1, Pos2, Pos3, Pos4, Pc1, Pc2, Pc3, Pc4, X, Y, Row, Col, Deg As Integer
+        Dim bRow, bCol, RowO, ColO, Pos1, Pos2, Pos3, Pos4, Pc1, Pc2, Pc3, Pc4, X, Y, PcPos, PcRow, PcCol As Integer
         bCol = pos(PosNo).Col
         ' The block's top-left is one row up and one column left of the clicked tile, so the click
         ' lands on its bottom-right corner. On the first row or column it is pinned to 1 so the
@@ -187,10 +187,9 @@ Partial Public Class frmGBSqr54
             ' place. Each later piece takes the place of a piece that has not moved yet.
             X = pc(Pc1).Obj.Location.X
             Y = pc(Pc1).Obj.Location.Y
-            Row = pc(Pc1).Pos
-            bRow = pc(Pc1).Row
-            Col = pc(Pc1).Col
-            Deg = pc(Pc1).Deg
+            PcPos = pc(Pc1).Pos
+            PcRow = pc(Pc1).Row
+            PcCol = pc(Pc1).Col
             pc(Pc1).Obj.Location = New Point(pc(Pc2).Obj.Location.X, pc(Pc2).Obj.Location.Y)
             pc(Pc1).Pos = pc(Pc2).Pos
             pc(Pc1).Row = pc(Pc2).Row
@@ -220,9 +219,9 @@ Partial Public Class frmGBSqr54
             pos(pc(Pc4).Pos).PcNo = Pc4
 
             pc(Pc3).Obj.Location = New Point(X, Y)
-            pc(Pc3).Pos = Row
-            pc(Pc3).Row = bRow
-            pc(Pc3).Col = Col
+            pc(Pc3).Pos = PcPos
+            pc(Pc3).Row = PcRow
+            pc(Pc3).Col = PcCol
             pc(Pc3).Obj.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
             pc(Pc3).Deg = CalcDeg(Pc3, True)
             pos(pc(Pc3).Pos).PcNo = Pc3
@@ -232,10 +231,9 @@ Partial Public Class frmGBSqr54
             ' Pc2's, and Pc2 to Pc1's saved place.
             X = pc(Pc1).Obj.Location.X
             Y = pc(Pc1).Obj.Location.Y
-            Row = pc(Pc1).Pos
-            bRow = pc(Pc1).Row
-            Col = pc(Pc1).Col
-            Deg = pc(Pc1).Deg
+            PcPos = pc(Pc1).Pos
+            PcRow = pc(Pc1).Row
+            PcCol = pc(Pc1).Col
 
             pc(Pc1).Obj.Location = New Point(pc(Pc3).Obj.Location.X, pc(Pc3).Obj.Location.Y)
             pc(Pc1).Pos = pc(Pc3).Pos
@@ -262,9 +260,9 @@ Partial Public Class frmGBSqr54
             pos(pc(Pc4).Pos).PcNo = Pc4
 
             pc(Pc2).Obj.Location = New Point(X, Y)
-            pc(Pc2).Pos = Row
-            pc(Pc2).Row = bRow
-            pc(Pc2).Col = Col
+            pc(Pc2).Pos = PcPos
+            pc(Pc2).Row = PcRow
+            pc(Pc2).Col = PcCol
             pc(Pc2).Obj.Image.RotateFlip(RotateFlipType.Rotate270FlipNone)
             pc(Pc2).Deg = CalcDeg(Pc2, False)
             pos(pc(Pc2).Pos).PcNo = Pc2
