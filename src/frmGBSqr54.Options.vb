@@ -351,24 +351,24 @@ Partial Public Class frmGBSqr54
             assem = System.Reflection.Assembly.GetExecutingAssembly
 
             Dim strScriptLocation As String = assem.Location
-            Dim strLocation As String = strScriptLocation
+            Dim strLocation As String
 
             ' GetDirectoryName drops the file name, leaving the folder that holds the program.
             strLocation = System.IO.Path.GetDirectoryName(strScriptLocation)
 
-            Dim currentDir As FileInfo
+            Dim configFile As FileInfo
 
             ' The file sits in the program's folder and is named after syreza.exe, the name .NET
             ' uses for that program's configuration file.
-            currentDir = New FileInfo(strLocation & Path.DirectorySeparatorChar & "syreza.exe.config")
+            configFile = New FileInfo(strLocation & Path.DirectorySeparatorChar & "syreza.exe.config")
 
-            If File.Exists(currentDir.ToString()) = False Then CreateConfig(currentDir.ToString())
+            If File.Exists(configFile.ToString()) = False Then CreateConfig(configFile.ToString())
 
             Dim xmlDoc As New System.Xml.XmlDocument
             ' With no resolver, external DTDs and entities referenced by the file are not fetched
             ' while loading.
             xmlDoc.XmlResolver = Nothing
-            xmlDoc.Load(currentDir.FullName)
+            xmlDoc.Load(configFile.FullName)
 
             Dim appsettings As Xml.XmlNode
 
@@ -447,7 +447,7 @@ Partial Public Class frmGBSqr54
 
             Next appsettings
 
-            xmlDoc.Save(currentDir.FullName)
+            xmlDoc.Save(configFile.FullName)
 
         Catch ex As Exception
             ' Any failure, including a missing key or value attribute, ends the update with this
@@ -481,22 +481,22 @@ Partial Public Class frmGBSqr54
             assem = System.Reflection.Assembly.GetExecutingAssembly
 
             Dim strScriptLocation As String = assem.Location
-            Dim strLocation As String = strScriptLocation
+            Dim strLocation As String
 
             strLocation = System.IO.Path.GetDirectoryName(strScriptLocation)
 
-            Dim currentDir As FileInfo
+            Dim configFile As FileInfo
 
-            currentDir = New FileInfo(strLocation & Path.DirectorySeparatorChar & "syreza.exe.config")
+            configFile = New FileInfo(strLocation & Path.DirectorySeparatorChar & "syreza.exe.config")
 
             ' Clearing the attributes first lets Delete succeed on a read-only file, which
             ' File.Delete would otherwise refuse.
-            If File.Exists(currentDir.ToString()) Then
-                File.SetAttributes(currentDir.ToString(), FileAttributes.Normal)
-                File.Delete(currentDir.ToString())
+            If File.Exists(configFile.ToString()) Then
+                File.SetAttributes(configFile.ToString(), FileAttributes.Normal)
+                File.Delete(configFile.ToString())
             End If
 
-            ReCreateConfig(currentDir.ToString())
+            ReCreateConfig(configFile.ToString())
 
         Catch e As Exception
             MsgBox(e.ToString(), MsgBoxStyle.Exclamation, "Save As Default Settings")
