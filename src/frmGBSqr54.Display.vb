@@ -114,10 +114,10 @@ Partial Public Class frmGBSqr54
         ShufflingIsActive = True
 
         Randomize()
-        For i = 1 To 54
+        For i = 1 To sMoves
 
             ' Rnd returns a value in [0, 1), so this picks a position from 1 to 54.
-            PosClicked = (Int((54 * Rnd()) + 1))
+            PosClicked = (Int((nCells * Rnd()) + 1))
 
             ' Each direction has an even chance.
             If ((Int((2 * Rnd()) + 1)) = 1) Then
@@ -134,9 +134,9 @@ Partial Public Class frmGBSqr54
 
             HideMover()
             ' Passes the fraction done, from 1/54 up to 1.
-            UpdateProgressBar(i / 54)
+            UpdateProgressBar(i / sMoves)
         Next
-        For i = 1 To 54
+        For i = 1 To sMoves
             ' Fields are copied one by one, so later writes to gMove leave sMove unchanged.
             sMove(i).Num = gMove(i).Num
             sMove(i).PosNo = gMove(i).PosNo
@@ -500,7 +500,7 @@ Partial Public Class frmGBSqr54
 
             PcBorderStyle = "None"
 
-            For i = 1 To 54
+            For i = 1 To nCells
                 pc(i).Obj.BorderStyle = BorderStyle.None
             Next
 
@@ -508,7 +508,7 @@ Partial Public Class frmGBSqr54
 
             PcBorderStyle = "Line"
 
-            For i = 1 To 54
+            For i = 1 To nCells
                 pc(i).Obj.BorderStyle = BorderStyle.FixedSingle
             Next
 
@@ -516,7 +516,7 @@ Partial Public Class frmGBSqr54
 
             PcBorderStyle = "Frame"
 
-            For i = 1 To 54
+            For i = 1 To nCells
                 pc(i).Obj.BorderStyle = BorderStyle.Fixed3D
             Next
 
@@ -587,7 +587,7 @@ Partial Public Class frmGBSqr54
             KnownColorName = Color.Navy
         ElseIf someColor.A = 255 And _
                someColor.R = 106 And _
-               someColor.G = degRot And _
+               someColor.G = 90 And _
                someColor.B = 205 Then
             KnownColorName = Color.SlateBlue
         ElseIf someColor.A = 255 And _

@@ -162,9 +162,9 @@ Partial Public Class frmGBSqr54
 		nMaxH = Screen.PrimaryScreen.Bounds.Height
 
 		'Defines standard form width
-		nStdW = nMaxW * 1D
+		nStdW = nMaxW * perStdSizeW
 		'Defines standard form height to 75% of standard form width
-		nStdH = nStdW * 0.75D
+		nStdH = nStdW * decStdProportion
 		' Ratio of sides is equal to 4:3
 
 		' If nStdH is greater than nMaxH, set it to nMaxH
@@ -258,8 +258,8 @@ Partial Public Class frmGBSqr54
 
 	Private Sub SetTitleLogoAndLabelPositions()
 
-		Dim nDisplayX, nDisplayY, i, temp1, temp2, temp3, nLabelY, nPicImgW, nPicImgH, nSpace As Integer
-		Dim fntTitle, fntShape, fntOtherLbl, fntRemarks As System.Drawing.Font
+		Dim nDisplayX, nDisplayY, i, nStatusLabelH, nShapeLabelH, nImageNameLabelH, nLabelW, nPicImgW, nPicImgH, nSpace As Integer
+		Dim fntTitle, fntShape, fntOtherLbl As System.Drawing.Font
 
 		'Set/Initialize the width and height of the Display Panel
 		nDisplayX = pnlDisplay.Width
@@ -277,26 +277,26 @@ Partial Public Class frmGBSqr54
 		'Set the dimensions of the labels
 		Select Case nMaxW
 			Case Is <= 640 'VGA Mode = 640 x 480
-				nLabelY = 0.9166666666666666 * nDisplayX
-				temp1 = 0.031578947368421054 * nDisplayY
-				temp2 = 0.06315789473684211 * nDisplayY
-				temp3 = 0.09473684210526316 * nDisplayY
+				nLabelW = 0.9166666666666666 * nDisplayX
+				nStatusLabelH = 0.031578947368421054 * nDisplayY
+				nShapeLabelH = 0.06315789473684211 * nDisplayY
+				nImageNameLabelH = 0.09473684210526316 * nDisplayY
 				fntTitle = New System.Drawing.Font("Comic Sans MS", 7.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 				fntShape = New System.Drawing.Font("Comic Sans MS", 7.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 				fntOtherLbl = New System.Drawing.Font("Comic Sans MS", 7.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 			Case Is <= 800 'SVGA Mode = 800 x 600
-				nLabelY = 0.9166666666666666 * nDisplayX
-				temp1 = 0.031578947368421054 * nDisplayY
-				temp2 = 0.06315789473684211 * nDisplayY
-				temp3 = 0.09473684210526316 * nDisplayY
+				nLabelW = 0.9166666666666666 * nDisplayX
+				nStatusLabelH = 0.031578947368421054 * nDisplayY
+				nShapeLabelH = 0.06315789473684211 * nDisplayY
+				nImageNameLabelH = 0.09473684210526316 * nDisplayY
 				fntTitle = New System.Drawing.Font("Comic Sans MS", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 				fntShape = New System.Drawing.Font("Comic Sans MS", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 				fntOtherLbl = New System.Drawing.Font("Comic Sans MS", 7.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 			Case Else
-				nLabelY = 0.9166666666666666 * nDisplayX
-				temp1 = 0.02631578947368421 * nDisplayY
-				temp2 = 0.05263157894736842 * nDisplayY
-				temp3 = 0.07894736842105263 * nDisplayY
+				nLabelW = 0.9166666666666666 * nDisplayX
+				nStatusLabelH = 0.02631578947368421 * nDisplayY
+				nShapeLabelH = 0.05263157894736842 * nDisplayY
+				nImageNameLabelH = 0.07894736842105263 * nDisplayY
 				fntTitle = New System.Drawing.Font("Comic Sans MS", 9, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 				fntShape = New System.Drawing.Font("Comic Sans MS", 9, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 				fntOtherLbl = New System.Drawing.Font("Comic Sans MS", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -308,34 +308,34 @@ Partial Public Class frmGBSqr54
 		End If
 
 		'Initialize the Shape Label 
-		lblShape.Width = nLabelY
-		lblShape.Height = temp2
+		lblShape.Width = nLabelW
+		lblShape.Height = nShapeLabelH
 		lblShape.Font = fntTitle
 		'Initialize the Image Panel
 		PnlPicImage.Width = nPicImgW
 		PnlPicImage.Height = nPicImgH
 		'Initialize the Image Name Label
-		lblImageName.Width = nLabelY
-		lblImageName.Height = temp3
+		lblImageName.Width = nLabelW
+		lblImageName.Height = nImageNameLabelH
 		lblImageName.Font = fntShape
 		'Initialize the Moves Label
-		lblMoves.Width = nLabelY
-		lblMoves.Height = temp1
+		lblMoves.Width = nLabelW
+		lblMoves.Height = nStatusLabelH
 		lblMoves.Font = fntOtherLbl
 		'Initialize the Completion Label
-		lblCompletion.Width = nLabelY
-		lblCompletion.Height = temp1
+		lblCompletion.Width = nLabelW
+		lblCompletion.Height = nStatusLabelH
 		lblCompletion.Font = fntOtherLbl
 		'Initialize the Timespan Label
-		lblTimeSpan.Width = nLabelY
-		lblTimeSpan.Height = temp1
+		lblTimeSpan.Width = nLabelW
+		lblTimeSpan.Height = nStatusLabelH
 		lblTimeSpan.Font = fntOtherLbl
 
 		'Initialize Display Controls Positions
 		i = picLogo.Height + nSpace + lblTitle.Height + nSpace * 3 + lblShape.Height + 0.5 * nSpace _
 		 + PnlPicImage.Height + 0.5 * nSpace + lblImageName.Height + lblMoves.Height + nSpace + lblCompletion.Height + nSpace + lblTimeSpan.Height
 		nDisplayY = (pnlDisplay.Height - i) / 2
-		nDisplayX = (pnlDisplay.Width - nLabelY) / 2
+		nDisplayX = (pnlDisplay.Width - nLabelW) / 2
 		picLogo.Location = New Point((pnlDisplay.Width - picLogo.Width) / 2, nDisplayY)
 		lblTitle.Location = New Point((pnlDisplay.Width - lblTitle.Width) / 2, nSpace + picLogo.Location.Y + picLogo.Height)
 		lblShape.Location = New Point(nDisplayX, nSpace * 3 + lblTitle.Location.Y + lblTitle.Height)
@@ -453,12 +453,12 @@ Partial Public Class frmGBSqr54
 	''' </summary>
 	Function CellDimension(ByVal Landscape)
 		
-		Dim h, w, h1, w1 As Decimal
+		Dim h, h1, w1 As Decimal
 		h = GBHeight - 20 - 20 'Gbsqr Height without boxborder 2*10
 		If Landscape Then
-			w1 = h * 9 / 6
+			w1 = h * nLong / nShort
 		Else
-			w1 = h * 6 / 9
+			w1 = h * nShort / nLong
 		End If
 		
 		' If the width at this height does not fit, the width is capped and the height is taken
@@ -467,28 +467,28 @@ Partial Public Class frmGBSqr54
 			w1 = GBWidth - 20 - 20
 			'reduce the size of h to properly fit the gameboard
 			If Landscape Then
-				h = w1 * 6 / 9
+				h = w1 * nShort / nLong
 			Else
-				h = w1 * 9 / 6
+				h = w1 * nLong / nShort
 			End If
 		End If
 		
 		If Landscape Then
-			h1 = Int(h / 6)
+			h1 = Int(h / nShort)
 			' An odd cell size is lowered by one, so every cell is an even number of pixels.
 			If (h1 / 2 - Int(h1 / 2)) > 0 Then
 				h1 = h1 - 1
 			End If
-			w1 = Int(w1 / 9)
+			w1 = Int(w1 / nLong)
 			If (w1 / 2 - Int(w1 / 2)) > 0 Then
 				w1 = w1 - 1
 			End If
 		Else
-			h1 = Int(h / 9)
+			h1 = Int(h / nLong)
 			If (h1 / 2 - Int(h1 / 2)) > 0 Then
 				h1 = h1 - 1
 			End If
-			w1 = Int(w1 / 6)
+			w1 = Int(w1 / nShort)
 			If (w1 / 2 - Int(w1 / 2)) > 0 Then
 				w1 = w1 - 1
 			End If
@@ -590,19 +590,19 @@ Partial Public Class frmGBSqr54
 	Private Sub UpdatePreviewSizeAndLocation()
 		
 		If ImageIsLandscape Then
-			pcPreview.Width = nCellDimL * 9
-			pcPreview.Height = nCellDimL * 6
+			pcPreview.Width = nCellDimL * nLong
+			pcPreview.Height = nCellDimL * nShort
 		Else
-			pcPreview.Width = nCellDimP * 6
-			pcPreview.Height = nCellDimP * 9
+			pcPreview.Width = nCellDimP * nShort
+			pcPreview.Height = nCellDimP * nLong
 		End If
 		
-		pnlBorder.Width = pcPreview.Width + 20
-		pnlBorder.Height = pcPreview.Height + 20
+		pnlBorder.Width = pcPreview.Width + 2 * Border
+		pnlBorder.Height = pcPreview.Height + 2 * Border
 		' The border panel adds a 10 px margin on each side and is centred in the board area,
 		' offset past the display panel and header.
 		pnlBorder.Location = New Point(Math.Floor(GBWidth - pnlBorder.Width - 2) / 2 + pnlDisplay.Width, Math.Floor((GBHeight - pnlBorder.Height - 2) / 2) + pnlHeader.Height + 1)
-		pcPreview.Location = New Point(10, 10)
+		pcPreview.Location = New Point(Border, Border)
 		
 	End Sub
 	
@@ -611,18 +611,18 @@ Partial Public Class frmGBSqr54
 		' nCellDim is set here from the orientation, so this must run before AssignPieceVariables.
 		If ImageIsLandscape Then
 			nCellDim = nCellDimL
-			pnlImage.Width = nCellDim * 9
-			pnlImage.Height = nCellDim * 6
+			pnlImage.Width = nCellDim * nLong
+			pnlImage.Height = nCellDim * nShort
 		Else
 			nCellDim = nCellDimP
-			pnlImage.Width = nCellDim * 6
-			pnlImage.Height = nCellDim * 9
+			pnlImage.Width = nCellDim * nShort
+			pnlImage.Height = nCellDim * nLong
 		End If
 		
-		pnlBorder.Width = pnlImage.Width + 20
-		pnlBorder.Height = pnlImage.Height + 20
+		pnlBorder.Width = pnlImage.Width + 2 * Border
+		pnlBorder.Height = pnlImage.Height + 2 * Border
 		pnlBorder.Location = New Point(Math.Floor(GBWidth - pnlBorder.Width - 2) / 2 + pnlDisplay.Width, Math.Floor((GBHeight - pnlBorder.Height - 2) / 2) + pnlHeader.Height + 1)
-		pnlImage.Location = New Point(10, 10)
+		pnlImage.Location = New Point(Border, Border)
 		
 	End Sub
 	
@@ -630,11 +630,11 @@ Partial Public Class frmGBSqr54
 		
 		' These must agree with ImageIsLandscape, or the loops below index past the 54 cells.
 		If ImageIsLandscape Then
-			nRows = 6
-			nCols = 9
+			nRows = nShort
+			nCols = nLong
 		Else
-			nRows = 9
-			nCols = 6
+			nRows = nLong
+			nCols = nShort
 		End If
 		
 	End Sub
@@ -648,7 +648,7 @@ Partial Public Class frmGBSqr54
 		
 		Dim nCol, nRow As Integer
 		Dim i As Integer
-		For i = 1 To 54
+		For i = 1 To nCells
 			pos(i).No = i
 			pos(i).PcNo = i
 			pc(i).Name = "pc" & i.ToString
@@ -692,7 +692,7 @@ Partial Public Class frmGBSqr54
 			Next 
 		Next 
 		
-		For i = 1 To 54
+		For i = 1 To nCells
 			pc(i).Obj.Width = nCellDim
 			pc(i).Obj.height = nCellDim
 			pc(i).Obj.location = New Point(pos(i).X, pos(i).Y)
@@ -706,11 +706,11 @@ Partial Public Class frmGBSqr54
 		DisableAllButtons()
 		ShowProgressBar("L O A D I N G   P I E C E S")
 		Dim i As Integer
-		For i = 1 To 54
+		For i = 1 To nCells
 			' The crop rectangle is the piece's pixel position, so pos must be filled first. The
 			' progress goes from 1/54 to 1. Refresh repaints after each piece.
 			pc(i).Obj.Image = Crop(imgOpen, pos(i).X, pos(i).Y, nCellDim, nCellDim)
-			UpdateProgressBar(i / 54)
+			UpdateProgressBar(i / nCells)
 			Refresh()
 		Next 
 		

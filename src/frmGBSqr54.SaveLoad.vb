@@ -45,11 +45,11 @@ Partial Public Class frmGBSqr54
         ' bright colours. ToKnownColor matches only colours built from a known name, so an
         ' ARGB-built colour with the same values falls through to the sums. The two RGB triples
         ' catch bright colours that the sums alone would send to white.
-        If Val(BCGameboard.R.ToString) + Val(BCGameboard.G.ToString) + Val(BCGameboard.B.ToString) > 511 _
+        If CInt(BCGameboard.R) + BCGameboard.G + BCGameboard.B > 511 _
           Or BCGameboard.ToKnownColor = KnownColor.DarkGoldenrod Or BCGameboard.ToKnownColor = KnownColor.Red _
           Or BCGameboard.ToKnownColor = KnownColor.Lime _
-          Or (Val(BCGameboard.R.ToString) = 255 And Val(BCGameboard.G.ToString) = 128 And Val(BCGameboard.B.ToString) = 0) _
-          Or (Val(BCGameboard.R.ToString) = 0 And Val(BCGameboard.G.ToString) = 192 And Val(BCGameboard.B.ToString) = 0) Then
+          Or (BCGameboard.R = 255 And BCGameboard.G = 128 And BCGameboard.B = 0) _
+          Or (BCGameboard.R = 0 And BCGameboard.G = 192 And BCGameboard.B = 0) Then
             pnlPBar.BackColor = Color.Black
             lblPBar.ForeColor = Color.Black
             lblPBarValue.ForeColor = Color.Black
@@ -61,13 +61,13 @@ Partial Public Class frmGBSqr54
             lblCompletion.ForeColor = Color.Black
             lblTimeSpan.ForeColor = Color.Black
         Else
-            If Val(BCGameboard.R.ToString) + Val(BCGameboard.G.ToString) + Val(BCGameboard.B.ToString) <= 200 _
+            If CInt(BCGameboard.R) + BCGameboard.G + BCGameboard.B <= 200 _
               Or BCGameboard.ToKnownColor = KnownColor.DarkSlateGray Or BCGameboard.ToKnownColor = KnownColor.Maroon _
               Or BCGameboard.ToKnownColor = KnownColor.Navy Or BCGameboard.ToKnownColor = KnownColor.Blue _
               Or BCGameboard.ToKnownColor = KnownColor.SlateBlue Or BCGameboard.ToKnownColor = KnownColor.Purple _
               Or BCGameboard.ToKnownColor = KnownColor.Gray _
-              Or (Val(BCGameboard.R.ToString) = 128 And Val(BCGameboard.G.ToString) = 128 And Val(BCGameboard.B.ToString) = 255) _
-              Or (Val(BCGameboard.R.ToString) = 192 And Val(BCGameboard.G.ToString) = 0 And Val(BCGameboard.B.ToString) = 192) _
+              Or (BCGameboard.R = 128 And BCGameboard.G = 128 And BCGameboard.B = 255) _
+              Or (BCGameboard.R = 192 And BCGameboard.G = 0 And BCGameboard.B = 192) _
               Then
                 pnlPBar.BackColor = Color.White
                 lblPBar.ForeColor = Color.White
@@ -83,7 +83,7 @@ Partial Public Class frmGBSqr54
                 ' Sums 201 to 383 get white text and 384 to 511 get black. For example Gray
                 ' (128,128,128) sums to 384 and would get black, but when it is the named Gray
                 ' colour the check above has already chosen white.
-                If Val(BCGameboard.R.ToString) + Val(BCGameboard.G.ToString) + Val(BCGameboard.B.ToString) < 384 Then
+                If CInt(BCGameboard.R) + BCGameboard.G + BCGameboard.B < 384 Then
                     pnlPBar.BackColor = Color.White
                     lblPBar.ForeColor = Color.White
                     lblPBarValue.ForeColor = Color.White
@@ -112,25 +112,25 @@ Partial Public Class frmGBSqr54
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         If SqIsPlaying Then
-            Dim nSvFLG As frmSaveGame
-            nSvFLG = New frmSaveGame
-            nSvFLG.Shape = Shape
-            nSvFLG.ImageName = ImageName
-            nSvFLG.SavePath = frmSelectPuzzle.strSavePath
-            Select Case nSvFLG.ShowDialog()
+            Dim frmSave As frmSaveGame
+            frmSave = New frmSaveGame
+            frmSave.Shape = Shape
+            frmSave.ImageName = ImageName
+            frmSave.SavePath = frmSelectPuzzle.strSavePath
+            Select Case frmSave.ShowDialog()
                 Case System.Windows.Forms.DialogResult.OK
                     Me.Refresh()
                     ' The save path is joined directly to the file name, so strSavePath must end
                     ' with a path separator.
-                    SaveGame(frmSelectPuzzle.strSavePath & nSvFLG.tbxFilename.Text & ".jzl")
+                    SaveGame(frmSelectPuzzle.strSavePath & frmSave.tbxFilename.Text & ".jzl")
                     ' A game that could not be saved goes on.
                     If Not SqIsPlaying Then NewGameSelected()
                 Case Else
                     Me.Refresh()
-                    nSvFLG.Dispose()
+                    frmSave.Dispose()
                     Exit Sub
             End Select
-            nSvFLG.Dispose()
+            frmSave.Dispose()
         End If
     End Sub
 
@@ -140,7 +140,6 @@ Partial Public Class frmGBSqr54
         tTimeEnd = DateAndTime.Now
         TimerSq.Stop()
         Dim Ctr As Int32
-        Dim nTicks As String = tTimeSpan.Ticks.ToString
         ' nMovesMax is the number of gMove entries written and reloaded.
         nMovesMax = nMoves 'store the maximim moves reached when loading back game
         SqIsPlaying = False  'avoid highlighting anymore during mouseover
@@ -183,14 +182,14 @@ Partial Public Class frmGBSqr54
             xtw.WriteElementString("ImageIsLandscape", ImageIsLandscape.ToString)
             ' This holds the elapsed time so far, not a start time, as ticks. For example 90
             ' seconds is written as 900000000.
-            xtw.WriteElementString("tTimeSpanStart", nTicks)
+            xtw.WriteElementString("tTimeSpanStart", tTimeSpan.Ticks.ToString)
             ' The shuffle always has 54 moves, stored in sMove(1) to sMove(54). Index 0 is never
             ' written.
-            xtw.WriteElementString("sMovesTotal", 54.ToString)
+            xtw.WriteElementString("sMovesTotal", sMoves.ToString)
             xtw.WriteElementString("nMovesTotal", nMovesMax.ToString)
             xtw.WriteEndElement()
             xtw.WriteStartElement("ShuffleMoves") 'record shuffle moves
-            For Ctr = 1 To 54
+            For Ctr = 1 To sMoves
                 xtw.WriteStartElement("sMove", Nothing)
                 xtw.WriteAttributeString("Num", sMove(Ctr).Num.ToString)
                 xtw.WriteAttributeString("PosNo", sMove(Ctr).PosNo.ToString)
@@ -245,20 +244,20 @@ Partial Public Class frmGBSqr54
     End Sub
 
     Private Sub SelectLoadGame()
-        Dim nLoadSqFLG As frmLoadGame
-        nLoadSqFLG = New frmLoadGame
-        nLoadSqFLG.SavePath = frmSelectPuzzle.strSavePath
-        Select Case nLoadSqFLG.ShowDialog()
+        Dim frmLoad As frmLoadGame
+        frmLoad = New frmLoadGame
+        frmLoad.SavePath = frmSelectPuzzle.strSavePath
+        Select Case frmLoad.ShowDialog()
             Case Windows.Forms.DialogResult.OK
                 Me.Refresh()
                 ' Cancelling the load dialog starts a new game selection instead of returning to
                 ' the previous one.
-                LoadGame(frmSelectPuzzle.strSavePath & nLoadSqFLG.tbxFilename.Text & ".jzl")
+                LoadGame(frmSelectPuzzle.strSavePath & frmLoad.tbxFilename.Text & ".jzl")
             Case Else
                 Me.Refresh()
                 NewGameSelected()
         End Select
-        nLoadSqFLG.Dispose()
+        frmLoad.Dispose()
     End Sub
 
     ''' <summary>
@@ -352,31 +351,31 @@ Partial Public Class frmGBSqr54
         ' When the clock was adjusted, the time is left out of the message and no best time is
         ' recorded.
         If ClockIsAdjusted = False Then
-            Dim nDaysFmt As String, nHrsFmt As String, nMinFmt As String, nSecFmt As String
+            Dim strDaysFmt As String, strHrsFmt As String, strMinFmt As String, strSecFmt As String
             ' Zero parts are dropped except seconds. For example 1 h 0 min 5 s gives "1 hour, 5
             ' seconds." and 2 min 0 s gives "2 minutes and 0 second."
             If tTimeSpan.Days = 0 Then
-                nDaysFmt = ""
+                strDaysFmt = ""
             Else
-                If tTimeSpan.Days = 1 Then nDaysFmt = "1 day, " Else nDaysFmt = "" & tTimeSpan.Days & " days, "
+                If tTimeSpan.Days = 1 Then strDaysFmt = "1 day, " Else strDaysFmt = "" & tTimeSpan.Days & " days, "
             End If
             If tTimeSpan.Hours = 0 Then
-                nHrsFmt = ""
+                strHrsFmt = ""
             Else
-                If tTimeSpan.Hours = 1 Then nHrsFmt = "1 hour, " Else nHrsFmt = "" & tTimeSpan.Hours & " hours, "
+                If tTimeSpan.Hours = 1 Then strHrsFmt = "1 hour, " Else strHrsFmt = "" & tTimeSpan.Hours & " hours, "
             End If
             If tTimeSpan.Minutes = 0 Then
-                nMinFmt = ""
+                strMinFmt = ""
             Else
-                If tTimeSpan.Minutes = 1 Then nMinFmt = "1 minute and " Else nMinFmt = "" & tTimeSpan.Minutes & " minutes and "
+                If tTimeSpan.Minutes = 1 Then strMinFmt = "1 minute and " Else strMinFmt = "" & tTimeSpan.Minutes & " minutes and "
             End If
             If tTimeSpan.Seconds = 0 Then
-                nSecFmt = "0 second. "
+                strSecFmt = "0 second. "
             Else
-                If tTimeSpan.Seconds = 1 Then nSecFmt = "1 second. " Else nSecFmt = "" & tTimeSpan.Seconds & " seconds. "
+                If tTimeSpan.Seconds = 1 Then strSecFmt = "1 second. " Else strSecFmt = "" & tTimeSpan.Seconds & " seconds. "
             End If
-            Dim nMsgInfo As String = "You have solved the " & lblShape.Text & " Puzzle with " & lblImageName.Text & " image in " _
-            & nMovesMax.ToString("n0") & " moves and in " & nDaysFmt & nHrsFmt & nMinFmt & nSecFmt
+            Dim strMsgInfo As String = "You have solved the " & lblShape.Text & " Puzzle with " & lblImageName.Text & " image in " _
+            & nMovesMax.ToString("n0") & " moves and in " & strDaysFmt & strHrsFmt & strMinFmt & strSecFmt
             BestTime.Player.TimeSpan = tTimeSpan
             ' Stored as days.hours.minutes.seconds with a trailing dot. For example 1 h 2 min 3 s
             ' gives "0.1.2.3.".
@@ -385,15 +384,15 @@ Partial Public Class frmGBSqr54
             BestTime.Player.Moves = nMovesMax
             BestTime.Player.Image = ImageName
             ' A top-ten result opens the best-time list instead of the message box.
-            If BestTime.IsTopTen(Shape, nMsgInfo) Then
+            If BestTime.IsTopTen(Shape, strMsgInfo) Then
                 ShowBestTime()
             Else
-                Info.MsgBox("Congratulations! ", nMsgInfo)
+                Info.MsgBox("Congratulations! ", strMsgInfo)
             End If
         Else
-            Dim nMsgInfo As String = "You have solved the " & lblShape.Text & " Puzzle with " & lblImageName.Text _
+            Dim strMsgInfo As String = "You have solved the " & lblShape.Text & " Puzzle with " & lblImageName.Text _
             & " image in " & nMovesMax.ToString("n0") & " moves."
-            Info.MsgBox("Congratulations! ", nMsgInfo)
+            Info.MsgBox("Congratulations! ", strMsgInfo)
         End If
         UpdateButtonsStatus()
         ShowPreviewHidePieces()
@@ -406,11 +405,11 @@ Partial Public Class frmGBSqr54
     End Sub
 
     Private Sub ShowBestTime()
-        Dim nShowBestTimeFLG As frmBestTime
-        nShowBestTimeFLG = New frmBestTime
-        nShowBestTimeFLG.Level = Shape
-        nShowBestTimeFLG.ShowDialog()
-        nShowBestTimeFLG.Dispose()
+        Dim frmBestTimeList As frmBestTime
+        frmBestTimeList = New frmBestTime
+        frmBestTimeList.Level = Shape
+        frmBestTimeList.ShowDialog()
+        frmBestTimeList.Dispose()
     End Sub
 
     Private Sub ShowProgressBar(ByVal strTitle As String)
@@ -498,8 +497,8 @@ Partial Public Class frmGBSqr54
                 Me.Location = New System.Drawing.Point(((nMaxW - nStdW) / 2), ((nMaxH - nStdH) / 2))
                 ' Centres the border within the gameboard area, shifted right by the display panel
                 ' and down by the header.
-                pnlBorder.Location = New System.Drawing.Point(Convert.ToInt32((Math.Floor(GBWidth - pnlBorder.Width - 2) / 2) + (pnlDisplay.Width)), _
-                CInt(Math.Floor((GBHeight - pnlBorder.Height - 2) / 2) + pnlHeader.Height))
+                pnlBorder.Location = New System.Drawing.Point((Math.Floor(GBWidth - pnlBorder.Width - 2) / 2) + (pnlDisplay.Width), _
+                Math.Floor((GBHeight - pnlBorder.Height - 2) / 2) + pnlHeader.Height)
                 pnlDisplay.Show()
                 pnlButtons.Show()
                 pnlCtrlBox.Location = New System.Drawing.Point(((pnlHeader.Width - pnlCtrlBox.Width) / 2), pnlCtrlBox.Location.Y)
@@ -512,10 +511,10 @@ Partial Public Class frmGBSqr54
     End Sub
 
     Private Sub OpenHelp()
-        Dim nHelpFLG As frmHelp
-        nHelpFLG = New frmHelp
-        nHelpFLG.ShowDialog()
-        nHelpFLG.Dispose()
+        Dim frmHelpPages As frmHelp
+        frmHelpPages = New frmHelp
+        frmHelpPages.ShowDialog()
+        frmHelpPages.Dispose()
     End Sub
 
 End Class

@@ -19,8 +19,8 @@ Public Class frmNewGame
     Dim FirstLoad As Boolean = True
 
     ''' <summary>
-    ''' The literal bounds 6 and 12 in CreateLargeImageListView and
-    ''' CheckSyrezaImageBasedOnOrientation must agree with this.
+    ''' The number of Syreza pictures. Each has a landscape and a portrait file, so the name and
+    ''' size tables below hold twice as many.
     ''' </summary>
     Const ImgCount As Integer = 6
 
@@ -77,7 +77,7 @@ Public Class frmNewGame
     ''' nLong and nCells before the form is shown. Making the preview thumbnail needs imgOpen to be
     ''' set.
     ''' </summary>
-    Private Sub frmNewGameImage_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmNewGame_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Display game level from user preference
         Select Case Level
             ' A Level outside 1-4 leaves the designer's defaults in place.
@@ -123,7 +123,7 @@ Public Class frmNewGame
         FirstLoad = False
     End Sub
 
-    Private Sub frmNewGameImage_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub frmNewGame_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         ' btnOtherImages sets DialogResult OK at the end of its click, which would close the form.
         ' Its handler clears OKToExit, so exactly one close is cancelled here and the flag is reset.
         If OKToExit = False Then
@@ -175,7 +175,7 @@ Public Class frmNewGame
         ShowSelectPuzzleLevel()
     End Sub
 
-    Private Sub lbllblPuzzleLevelTabButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LblPuzzleLevelTabButton.MouseMove
+    Private Sub lblPuzzleLevelTabButton_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LblPuzzleLevelTabButton.MouseMove
         LblPuzzleLevelTabButton.ForeColor = Color.Black
     End Sub
 
@@ -273,7 +273,7 @@ Public Class frmNewGame
             Dim oneFI As System.IO.FileInfo
             Dim di As New System.IO.DirectoryInfo(ImagesPath)
             For Each oneFI In di.GetFiles
-                For intIndex = 1 To 6 'ImgCount(==6)
+                For intIndex = 1 To ImgCount
                     ' Only the landscape entries 1-6 are listed. A file must match name, date and
                     ' size at the same index.
                     If oneFI.Name = strFName(intIndex) And FileDateTime(oneFI.FullName) = dateImgFiles And FileLen(oneFI.FullName) = intFSize(intIndex) Then
@@ -535,7 +535,7 @@ Public Class frmNewGame
                     Dim n As Integer = 0
                     ' If no entry matches, n stays 0 and the size is compared against intFSize(0),
                     ' which is never assigned.
-                    For k = 1 To 12
+                    For k = 1 To ImgCount * 2
                         If tempImgName & ImgFilenameLExt = strFName(k) Then
                             n = k
                         End If
