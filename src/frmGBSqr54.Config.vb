@@ -248,63 +248,63 @@ Partial Public Class frmGBSqr54
             Case Else
                 ' ToArgb includes alpha, so these two checks need alpha, red, green and blue all
                 ' to match. The R/G/B checks below ignore alpha.
-                If BCGameboard.ToArgb.ToString = "-2448096" Then
+                If BCGameboard.ToArgb = -2448096 Then
                     lblTitle.ImageIndex = 3
-                ElseIf BCGameboard.ToArgb.ToString = "-8388480" Then
+                ElseIf BCGameboard.ToArgb = -8388480 Then
                     lblTitle.ImageIndex = 9
-                ElseIf Val(BCGameboard.R.ToString) = 96 And Val(BCGameboard.G.ToString) = 0 And Val(BCGameboard.B.ToString) = 0 Then
+                ElseIf BCGameboard.R = 96 And BCGameboard.G = 0 And BCGameboard.B = 0 Then
                     lblTitle.ImageIndex = 19
-                ElseIf Val(BCGameboard.R.ToString) = 0 And Val(BCGameboard.G.ToString) = 64 And Val(BCGameboard.B.ToString) = 64 Then
+                ElseIf BCGameboard.R = 0 And BCGameboard.G = 64 And BCGameboard.B = 64 Then
                     lblTitle.ImageIndex = 20
-                ElseIf Val(BCGameboard.R.ToString) = 255 And Val(BCGameboard.G.ToString) = 192 And Val(BCGameboard.B.ToString) = 192 Then
+                ElseIf BCGameboard.R = 255 And BCGameboard.G = 192 And BCGameboard.B = 192 Then
                     lblTitle.ImageIndex = 14
-                ElseIf Val(BCGameboard.R.ToString) = 255 And Val(BCGameboard.G.ToString) = 128 And Val(BCGameboard.B.ToString) = 128 Then
+                ElseIf BCGameboard.R = 255 And BCGameboard.G = 128 And BCGameboard.B = 128 Then
                     lblTitle.ImageIndex = 14
-                ElseIf Val(BCGameboard.R.ToString) = 192 And Val(BCGameboard.G.ToString) = 0 And Val(BCGameboard.B.ToString) = 0 Then
+                ElseIf BCGameboard.R = 192 And BCGameboard.G = 0 And BCGameboard.B = 0 Then
                     lblTitle.ImageIndex = 6
-                ElseIf Val(BCGameboard.R.ToString) = 64 And Val(BCGameboard.G.ToString) = 0 And Val(BCGameboard.B.ToString) = 0 Then
+                ElseIf BCGameboard.R = 64 And BCGameboard.G = 0 And BCGameboard.B = 0 Then
                     lblTitle.ImageIndex = 19
-                ElseIf Val(BCGameboard.R.ToString) = 255 And Val(BCGameboard.G.ToString) = 224 And Val(BCGameboard.B.ToString) = 192 Then
+                ElseIf BCGameboard.R = 255 And BCGameboard.G = 224 And BCGameboard.B = 192 Then
                     lblTitle.ImageIndex = 14
-                ElseIf Val(BCGameboard.R.ToString) = 255 And Val(BCGameboard.G.ToString) = 192 And Val(BCGameboard.B.ToString) = 128 Then
+                ElseIf BCGameboard.R = 255 And BCGameboard.G = 192 And BCGameboard.B = 128 Then
                     lblTitle.ImageIndex = 14
-                ElseIf Val(BCGameboard.R.ToString) = 255 And Val(BCGameboard.G.ToString) = 128 And Val(BCGameboard.B.ToString) = 0 Then
+                ElseIf BCGameboard.R = 255 And BCGameboard.G = 128 And BCGameboard.B = 0 Then
                     lblTitle.ImageIndex = 3
-                ElseIf Val(BCGameboard.R.ToString) = 192 And Val(BCGameboard.G.ToString) = 64 And Val(BCGameboard.B.ToString) = 0 Then
+                ElseIf BCGameboard.R = 192 And BCGameboard.G = 64 And BCGameboard.B = 0 Then
                     lblTitle.ImageIndex = 6
-                ElseIf Val(BCGameboard.R.ToString) = 128 And Val(BCGameboard.G.ToString) = 64 And Val(BCGameboard.B.ToString) = 0 Then
+                ElseIf BCGameboard.R = 128 And BCGameboard.G = 64 And BCGameboard.B = 0 Then
                     lblTitle.ImageIndex = 6
-                ElseIf Val(BCGameboard.R.ToString) = 128 And Val(BCGameboard.G.ToString) = 64 And Val(BCGameboard.B.ToString) = 64 Then
+                ElseIf BCGameboard.R = 128 And BCGameboard.G = 64 And BCGameboard.B = 64 Then
                     lblTitle.ImageIndex = 6
-                ElseIf Val(BCGameboard.R.ToString) = 255 And Val(BCGameboard.G.ToString) = 255 And Val(BCGameboard.B.ToString) = 128 Then
+                ElseIf BCGameboard.R = 255 And BCGameboard.G = 255 And BCGameboard.B = 128 Then
                     lblTitle.ImageIndex = 15
-                ElseIf Val(BCGameboard.R.ToString) = 192 And Val(BCGameboard.G.ToString) = 192 And Val(BCGameboard.B.ToString) = 0 Then
+                ElseIf BCGameboard.R = 192 And BCGameboard.G = 192 And BCGameboard.B = 0 Then
                     lblTitle.ImageIndex = 15
-                ElseIf Val(BCGameboard.R.ToString) = 64 And Val(BCGameboard.G.ToString) = 64 And Val(BCGameboard.B.ToString) = 0 Then
+                ElseIf BCGameboard.R = 64 And BCGameboard.G = 64 And BCGameboard.B = 0 Then
                     lblTitle.ImageIndex = 20
-                ElseIf Val(BCGameboard.R.ToString) = 128 And Val(BCGameboard.G.ToString) = 255 And Val(BCGameboard.B.ToString) = 128 Then
+                ElseIf BCGameboard.R = 128 And BCGameboard.G = 255 And BCGameboard.B = 128 Then
                     lblTitle.ImageIndex = 10
-                ElseIf Val(BCGameboard.R.ToString) = 0 And Val(BCGameboard.G.ToString) = 192 And Val(BCGameboard.B.ToString) = 0 Then
+                ElseIf BCGameboard.R = 0 And BCGameboard.G = 192 And BCGameboard.B = 0 Then
                     lblTitle.ImageIndex = 16
-                ElseIf Val(BCGameboard.R.ToString) = 0 And Val(BCGameboard.G.ToString) = 64 And Val(BCGameboard.B.ToString) = 0 Then
+                ElseIf BCGameboard.R = 0 And BCGameboard.G = 64 And BCGameboard.B = 0 Then
                     lblTitle.ImageIndex = 20
-                ElseIf Val(BCGameboard.R.ToString) = 0 And Val(BCGameboard.G.ToString) = 192 And Val(BCGameboard.B.ToString) = 192 Then
+                ElseIf BCGameboard.R = 0 And BCGameboard.G = 192 And BCGameboard.B = 192 Then
                     lblTitle.ImageIndex = 10
-                ElseIf Val(BCGameboard.R.ToString) = 0 And Val(BCGameboard.G.ToString) = 64 And Val(BCGameboard.B.ToString) = 64 Then
+                ElseIf BCGameboard.R = 0 And BCGameboard.G = 64 And BCGameboard.B = 64 Then
                     lblTitle.ImageIndex = 20
-                ElseIf Val(BCGameboard.R.ToString) = 128 And Val(BCGameboard.G.ToString) = 128 And Val(BCGameboard.B.ToString) = 255 Then
+                ElseIf BCGameboard.R = 128 And BCGameboard.G = 128 And BCGameboard.B = 255 Then
                     lblTitle.ImageIndex = 8
-                ElseIf Val(BCGameboard.R.ToString) = 0 And Val(BCGameboard.G.ToString) = 0 And Val(BCGameboard.B.ToString) = 192 Then
+                ElseIf BCGameboard.R = 0 And BCGameboard.G = 0 And BCGameboard.B = 192 Then
                     lblTitle.ImageIndex = 7
-                ElseIf Val(BCGameboard.R.ToString) = 0 And Val(BCGameboard.G.ToString) = 0 And Val(BCGameboard.B.ToString) = 64 Then
+                ElseIf BCGameboard.R = 0 And BCGameboard.G = 0 And BCGameboard.B = 64 Then
                     lblTitle.ImageIndex = 11
-                ElseIf Val(BCGameboard.R.ToString) = 192 And Val(BCGameboard.G.ToString) = 0 And Val(BCGameboard.B.ToString) = 192 Then
+                ElseIf BCGameboard.R = 192 And BCGameboard.G = 0 And BCGameboard.B = 192 Then
                     lblTitle.ImageIndex = 9
-                ElseIf Val(BCGameboard.R.ToString) = 64 And Val(BCGameboard.G.ToString) = 0 And Val(BCGameboard.B.ToString) = 64 Then
+                ElseIf BCGameboard.R = 64 And BCGameboard.G = 0 And BCGameboard.B = 64 Then
                     lblTitle.ImageIndex = 11
-                ElseIf Val(BCGameboard.R.ToString) + Val(BCGameboard.G.ToString) + Val(BCGameboard.B.ToString) >= 638 Then
+                ElseIf CInt(BCGameboard.R) + BCGameboard.G + BCGameboard.B >= 638 Then
                     lblTitle.ImageIndex = 10
-                ElseIf Val(BCGameboard.R.ToString) + Val(BCGameboard.G.ToString) + Val(BCGameboard.B.ToString) <= 192 Then
+                ElseIf CInt(BCGameboard.R) + BCGameboard.G + BCGameboard.B <= 192 Then
                     lblTitle.ImageIndex = 11
                 Else
                     lblTitle.ImageIndex = 11
