@@ -500,7 +500,7 @@ Public Class BestTime
         nSeconds = tTimeSpan.Seconds
 
         TempTime = New String() {nDays.ToString, ".", nHours.ToString, ":", nMinutes.ToString, ":", nSeconds.ToString}
-        Temp = CStr(String.Concat(TempTime))
+        Temp = String.Concat(TempTime)
 
         Return Temp
     End Function

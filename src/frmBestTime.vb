@@ -254,20 +254,18 @@ Partial Public Class frmBestTime
             lblT10.Text = ""
         End If
 
-        ' Val reads the leading number of Moves, so text with no leading digits becomes 0. Unlike
-        ' the time column, a zero count is not blanked and shows as "0". "n0" rounds to a whole
-        ' number and adds the current culture's group separators, e.g. 1234 becomes "1,234" under
-        ' en-US.
-        lblM1.Text = Val(BestTime.Simple(1).Moves).ToString("n0")
-        lblM2.Text = Val(BestTime.Simple(2).Moves).ToString("n0")
-        lblM3.Text = Val(BestTime.Simple(3).Moves).ToString("n0")
-        lblM4.Text = Val(BestTime.Simple(4).Moves).ToString("n0")
-        lblM5.Text = Val(BestTime.Simple(5).Moves).ToString("n0")
-        lblM6.Text = Val(BestTime.Simple(6).Moves).ToString("n0")
-        lblM7.Text = Val(BestTime.Simple(7).Moves).ToString("n0")
-        lblM8.Text = Val(BestTime.Simple(8).Moves).ToString("n0")
-        lblM9.Text = Val(BestTime.Simple(9).Moves).ToString("n0")
-        lblM10.Text = Val(BestTime.Simple(10).Moves).ToString("n0")
+        ' Unlike the time column, a zero count is not blanked and shows as "0". "n0" adds the
+        ' current culture's group separators, e.g. 1234 becomes "1,234" under en-US.
+        lblM1.Text = BestTime.Simple(1).Moves.ToString("n0")
+        lblM2.Text = BestTime.Simple(2).Moves.ToString("n0")
+        lblM3.Text = BestTime.Simple(3).Moves.ToString("n0")
+        lblM4.Text = BestTime.Simple(4).Moves.ToString("n0")
+        lblM5.Text = BestTime.Simple(5).Moves.ToString("n0")
+        lblM6.Text = BestTime.Simple(6).Moves.ToString("n0")
+        lblM7.Text = BestTime.Simple(7).Moves.ToString("n0")
+        lblM8.Text = BestTime.Simple(8).Moves.ToString("n0")
+        lblM9.Text = BestTime.Simple(9).Moves.ToString("n0")
+        lblM10.Text = BestTime.Simple(10).Moves.ToString("n0")
 
         ' Image names are cut to MaxImage characters, the same way names are cut to MaxName.
         lblI1.Text = Mid(BestTime.Simple(1).Image, 1, MaxImage)
@@ -358,16 +356,16 @@ Partial Public Class frmBestTime
             lblT10.Text = ""
         End If
 
-        lblM1.Text = Val(BestTime.Standard(1).Moves).ToString("n0")
-        lblM2.Text = Val(BestTime.Standard(2).Moves).ToString("n0")
-        lblM3.Text = Val(BestTime.Standard(3).Moves).ToString("n0")
-        lblM4.Text = Val(BestTime.Standard(4).Moves).ToString("n0")
-        lblM5.Text = Val(BestTime.Standard(5).Moves).ToString("n0")
-        lblM6.Text = Val(BestTime.Standard(6).Moves).ToString("n0")
-        lblM7.Text = Val(BestTime.Standard(7).Moves).ToString("n0")
-        lblM8.Text = Val(BestTime.Standard(8).Moves).ToString("n0")
-        lblM9.Text = Val(BestTime.Standard(9).Moves).ToString("n0")
-        lblM10.Text = Val(BestTime.Standard(10).Moves).ToString("n0")
+        lblM1.Text = BestTime.Standard(1).Moves.ToString("n0")
+        lblM2.Text = BestTime.Standard(2).Moves.ToString("n0")
+        lblM3.Text = BestTime.Standard(3).Moves.ToString("n0")
+        lblM4.Text = BestTime.Standard(4).Moves.ToString("n0")
+        lblM5.Text = BestTime.Standard(5).Moves.ToString("n0")
+        lblM6.Text = BestTime.Standard(6).Moves.ToString("n0")
+        lblM7.Text = BestTime.Standard(7).Moves.ToString("n0")
+        lblM8.Text = BestTime.Standard(8).Moves.ToString("n0")
+        lblM9.Text = BestTime.Standard(9).Moves.ToString("n0")
+        lblM10.Text = BestTime.Standard(10).Moves.ToString("n0")
 
         lblI1.Text = Mid(BestTime.Standard(1).Image, 1, MaxImage)
         lblI2.Text = Mid(BestTime.Standard(2).Image, 1, MaxImage)
@@ -459,16 +457,16 @@ Partial Public Class frmBestTime
         End If
 
 
-        lblM1.Text = Val(BestTime.Extreme(1).Moves).ToString("n0")
-        lblM2.Text = Val(BestTime.Extreme(2).Moves).ToString("n0")
-        lblM3.Text = Val(BestTime.Extreme(3).Moves).ToString("n0")
-        lblM4.Text = Val(BestTime.Extreme(4).Moves).ToString("n0")
-        lblM5.Text = Val(BestTime.Extreme(5).Moves).ToString("n0")
-        lblM6.Text = Val(BestTime.Extreme(6).Moves).ToString("n0")
-        lblM7.Text = Val(BestTime.Extreme(7).Moves).ToString("n0")
-        lblM8.Text = Val(BestTime.Extreme(8).Moves).ToString("n0")
-        lblM9.Text = Val(BestTime.Extreme(9).Moves).ToString("n0")
-        lblM10.Text = Val(BestTime.Extreme(10).Moves).ToString("n0")
+        lblM1.Text = BestTime.Extreme(1).Moves.ToString("n0")
+        lblM2.Text = BestTime.Extreme(2).Moves.ToString("n0")
+        lblM3.Text = BestTime.Extreme(3).Moves.ToString("n0")
+        lblM4.Text = BestTime.Extreme(4).Moves.ToString("n0")
+        lblM5.Text = BestTime.Extreme(5).Moves.ToString("n0")
+        lblM6.Text = BestTime.Extreme(6).Moves.ToString("n0")
+        lblM7.Text = BestTime.Extreme(7).Moves.ToString("n0")
+        lblM8.Text = BestTime.Extreme(8).Moves.ToString("n0")
+        lblM9.Text = BestTime.Extreme(9).Moves.ToString("n0")
+        lblM10.Text = BestTime.Extreme(10).Moves.ToString("n0")
 
         lblI1.Text = Mid(BestTime.Extreme(1).Image, 1, MaxImage)
         lblI2.Text = Mid(BestTime.Extreme(2).Image, 1, MaxImage)
@@ -558,16 +556,16 @@ Partial Public Class frmBestTime
             lblT10.Text = ""
         End If
 
-        lblM1.Text = Val(BestTime.Genius(1).Moves).ToString("n0")
-        lblM2.Text = Val(BestTime.Genius(2).Moves).ToString("n0")
-        lblM3.Text = Val(BestTime.Genius(3).Moves).ToString("n0")
-        lblM4.Text = Val(BestTime.Genius(4).Moves).ToString("n0")
-        lblM5.Text = Val(BestTime.Genius(5).Moves).ToString("n0")
-        lblM6.Text = Val(BestTime.Genius(6).Moves).ToString("n0")
-        lblM7.Text = Val(BestTime.Genius(7).Moves).ToString("n0")
-        lblM8.Text = Val(BestTime.Genius(8).Moves).ToString("n0")
-        lblM9.Text = Val(BestTime.Genius(9).Moves).ToString("n0")
-        lblM10.Text = Val(BestTime.Genius(10).Moves).ToString("n0")
+        lblM1.Text = BestTime.Genius(1).Moves.ToString("n0")
+        lblM2.Text = BestTime.Genius(2).Moves.ToString("n0")
+        lblM3.Text = BestTime.Genius(3).Moves.ToString("n0")
+        lblM4.Text = BestTime.Genius(4).Moves.ToString("n0")
+        lblM5.Text = BestTime.Genius(5).Moves.ToString("n0")
+        lblM6.Text = BestTime.Genius(6).Moves.ToString("n0")
+        lblM7.Text = BestTime.Genius(7).Moves.ToString("n0")
+        lblM8.Text = BestTime.Genius(8).Moves.ToString("n0")
+        lblM9.Text = BestTime.Genius(9).Moves.ToString("n0")
+        lblM10.Text = BestTime.Genius(10).Moves.ToString("n0")
 
 
         lblI1.Text = Mid(BestTime.Genius(1).Image, 1, MaxImage)

@@ -87,7 +87,7 @@ Public Class frmHelp
     Private Sub frmHelp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' FromArgb(255, 0, 64, 64) is the opaque color (0, 64, 64). The designer gives this same
         ' color to every topic and sub-topic button.
-        BtnColor = Color.FromArgb(CInt(&HFF), CInt(&H0), CInt(&H40), CInt(&H40))
+        BtnColor = Color.FromArgb(&HFF, &H0, &H40, &H40)
         BtnColorClk = Color.Teal
         ' This must be 0 before the btn8_Click call. With 0, the early exit does not fire,
         ' RestoreButtonSettings matches no case, and DisplayHelp has no earlier panel to hide.
